@@ -1,5 +1,5 @@
 Imports System.Data
-Imports System.Data.OleDb
+Imports JetOleDb
 
 ''' <summary>
 ''' Keeps an adapter and its filled DataSet so edited rows can be written back. Only the first table

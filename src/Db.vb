@@ -1,6 +1,6 @@
 Imports System
 Imports System.Data
-Imports System.Data.OleDb
+Imports JetOleDb
 
 ''' <summary>
 ''' Wraps one OleDbConnection. Open must be called before any query method, since each one uses the

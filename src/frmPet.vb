@@ -40,7 +40,7 @@ L0:
 	Private Sub cmdAddNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddNew.Click
         Try
             Dim tOwner As New Owner()
-            tOwner.Mode() = "ADD"
+            tOwner.Mode = "ADD"
             Dim fOwner As New frmOwner(tOwner)
             fOwner.ShowDialog()
             If tOwner.Mode = "SAVED" Then
@@ -83,22 +83,22 @@ L0:
     Private Sub cmdNewVet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNewVet.Click
         On Error GoTo L0
         
-        VetTable_Renamed.Mode() = "ADD"
+        VetTable_Renamed.Mode = "ADD"
         Dim fVet As New frmAddEditVet()
         fVet.ShowDialog()
 
-        If VetTable_Renamed.Mode() = "SAVED" Then
-            If Not VetExists(VetTable_Renamed.Name()) Then
+        If VetTable_Renamed.Mode = "SAVED" Then
+            If Not VetExists(VetTable_Renamed.Name) Then
                 Dim tdu As DataUpdater = gdb.SelectUpdateable("Select * From Veterinarians Where 1=2", "VetID")
                 Dim NewVetID As Integer
                 Dim NewVetRow As DataRow = tdu.NewRow()
-                NewVetRow("VetName") = VetTable_Renamed.Name()
+                NewVetRow("VetName") = VetTable_Renamed.Name
                 tdu.AddRow(NewVetRow)
                 tdu.Update()
                 NewVetID = NewVetRow("VetID")
                 tdu.Close()
-                cboVet.Items.Add(New VB6.ListBoxItem(VetTable_Renamed.Name(), NewVetID))
-                cboVet.Text = VetTable_Renamed.Name()
+                cboVet.Items.Add(New VB6.ListBoxItem(VetTable_Renamed.Name, NewVetID))
+                cboVet.Text = VetTable_Renamed.Name
             Else
                 gnRetVal = MsgBox("This vet already exists", MsgBoxStyle.Information)
             End If
@@ -155,7 +155,7 @@ L0:
                         lblLicenseExpDate.Text = "12/31/" & VB.Year(NewTagNum_Renamed.LicenseDate) + 1
                     End If
                     If SavePet() Then
-                        If Not TagNumberWasChanged(NewTagNum_Renamed.TagNumber()) Then
+                        If Not TagNumberWasChanged(NewTagNum_Renamed.TagNumber) Then
                             IncrementTagNumber()
                         End If
                         PrintLicense(CInt(txtAnimalID.Text), NewTagNum_Renamed.CopiesToPrint)
@@ -581,7 +581,7 @@ L0:
             If _owner.Mode = "VALUESELECTED" Or _owner.Mode = "SAVED" Then
                 With Me
                     ' Get row from db
-                    SqlString = "Select * From Owners O, ZipCodes Z Where O.CityStateZipID = Z.CityStateZipID and O.OwnerID = " & _owner.OwnerID()
+                    SqlString = "Select * From Owners O, ZipCodes Z Where O.CityStateZipID = Z.CityStateZipID and O.OwnerID = " & _owner.OwnerID
                     Dim TempRow As DataRow = gdb.SelectRow(SqlString)
                     ' Fill Form
                     .txtLastName.Text = NoNullString(TempRow("LastName"))

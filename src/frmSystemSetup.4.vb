@@ -64,17 +64,17 @@ ErrHandler:
         Me.lstSexTypesAndFees.Columns.Clear()
         ' Each of the 11 columns takes 20% of the list width, e.g. 100 px of a 500 px list, so the
         ' columns span 1100 px and scroll sideways.
-        Me.lstSexTypesAndFees.Columns.Add("Sex Type", PanelWidth * 0.2, HorizontalAlignment.Left)
-        Me.lstSexTypesAndFees.Columns.Add("Animal Type", PanelWidth * 0.2, HorizontalAlignment.Left)
-        Me.lstSexTypesAndFees.Columns.Add("Fee", PanelWidth * 0.2, HorizontalAlignment.Right)
-        Me.lstSexTypesAndFees.Columns.Add("Split 1", PanelWidth * 0.2, HorizontalAlignment.Right)
-        Me.lstSexTypesAndFees.Columns.Add("Split 1 Description", PanelWidth * 0.2, HorizontalAlignment.Left)
-        Me.lstSexTypesAndFees.Columns.Add("Split 2", PanelWidth * 0.2, HorizontalAlignment.Right)
-        Me.lstSexTypesAndFees.Columns.Add("Split 2 Description", PanelWidth * 0.2, HorizontalAlignment.Left)
-        Me.lstSexTypesAndFees.Columns.Add("Split 3", PanelWidth * 0.2, HorizontalAlignment.Right)
-        Me.lstSexTypesAndFees.Columns.Add("Split 3 Description", PanelWidth * 0.2, HorizontalAlignment.Left)
-        Me.lstSexTypesAndFees.Columns.Add("Split 4", PanelWidth * 0.2, HorizontalAlignment.Right)
-        Me.lstSexTypesAndFees.Columns.Add("Split 4 Description", PanelWidth * 0.2, HorizontalAlignment.Left)
+        Me.lstSexTypesAndFees.Columns.Add("Sex Type", CInt(PanelWidth * 0.2), HorizontalAlignment.Left)
+        Me.lstSexTypesAndFees.Columns.Add("Animal Type", CInt(PanelWidth * 0.2), HorizontalAlignment.Left)
+        Me.lstSexTypesAndFees.Columns.Add("Fee", CInt(PanelWidth * 0.2), HorizontalAlignment.Right)
+        Me.lstSexTypesAndFees.Columns.Add("Split 1", CInt(PanelWidth * 0.2), HorizontalAlignment.Right)
+        Me.lstSexTypesAndFees.Columns.Add("Split 1 Description", CInt(PanelWidth * 0.2), HorizontalAlignment.Left)
+        Me.lstSexTypesAndFees.Columns.Add("Split 2", CInt(PanelWidth * 0.2), HorizontalAlignment.Right)
+        Me.lstSexTypesAndFees.Columns.Add("Split 2 Description", CInt(PanelWidth * 0.2), HorizontalAlignment.Left)
+        Me.lstSexTypesAndFees.Columns.Add("Split 3", CInt(PanelWidth * 0.2), HorizontalAlignment.Right)
+        Me.lstSexTypesAndFees.Columns.Add("Split 3 Description", CInt(PanelWidth * 0.2), HorizontalAlignment.Left)
+        Me.lstSexTypesAndFees.Columns.Add("Split 4", CInt(PanelWidth * 0.2), HorizontalAlignment.Right)
+        Me.lstSexTypesAndFees.Columns.Add("Split 4 Description", CInt(PanelWidth * 0.2), HorizontalAlignment.Left)
 
         For Each dbItem In dbList.Rows
             ' Keeps the form painting while a long table loads.
