@@ -369,7 +369,6 @@ Partial Class frmMain
         Me.tbbSetup.ImageIndex = 3
         Me.tbbSetup.Name = "tbbSetup"
         Me.tbbSetup.ToolTipText = "Setup"
-        Me.tbbSetup.Visible = False
         '
         'ToolBarButton2
         '
@@ -381,7 +380,6 @@ Partial Class frmMain
         Me.tbbOwner.ImageIndex = 1
         Me.tbbOwner.Name = "tbbOwner"
         Me.tbbOwner.ToolTipText = "Owner"
-        Me.tbbOwner.Visible = False
         '
         'tbbDog
         '
@@ -405,7 +403,6 @@ Partial Class frmMain
         Me.tbbReport.ImageIndex = 4
         Me.tbbReport.Name = "tbbReport"
         Me.tbbReport.ToolTipText = "Reports"
-        Me.tbbReport.Visible = False
         '
         'frmMain
         '
