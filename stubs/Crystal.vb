@@ -1,8 +1,9 @@
 ' Stand-in for Crystal Reports (CrystalDecisions.*), a report renderer that cannot be had here. A
 ' report definition is a plain text file of "Key: value" lines (Title, Tables, Fields, Where,
-' Group By, Order By, Totals). The report reads its rows through the Jet stand-in from the database
-' file that ApplyLogOnInfo names, narrowed by RecordSelectionFormula, and renders them as text:
-' the printer, a device, gets that text on standard output; the viewer shows it.
+' Group By, Order By, Totals; Layout: Record puts each field on a line of its own). The report
+' reads its rows through the Jet stand-in from the database file that ApplyLogOnInfo names,
+' narrowed by RecordSelectionFormula, and renders them as text: the printer, a device, gets that
+' text on standard output; the viewer shows it.
 Imports System.ComponentModel
 Imports System.Data
 Imports System.Globalization
@@ -151,9 +152,18 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Dim out As New StringBuilder()
             out.AppendLine(Value("Title"))
             out.AppendLine()
-            For Each r As String() In cells
-                out.AppendLine(String.Join("  ", r.Select(Function(c, i) c.PadRight(widths(i)))).TrimEnd())
-            Next
+            If Value("Layout") = "Record" Then
+                For Each r As String() In cells.Skip(1)
+                    For i As Integer = 0 To r.Length - 1
+                        out.AppendLine(cells(0)(i).PadRight(widths.Max()) & "  " & r(i))
+                    Next
+                    out.AppendLine()
+                Next
+            Else
+                For Each r As String() In cells
+                    out.AppendLine(String.Join("  ", r.Select(Function(c, i) c.PadRight(widths(i)))).TrimEnd())
+                Next
+            End If
             out.AppendLine()
             out.AppendLine(table.Rows.Count & " record(s)")
             For Each name As String In Value("Totals").Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
@@ -165,7 +175,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Private Shared Function Show(ByVal v As Object) As String
             If TypeOf v Is Date Then Return CDate(v).ToString("d", CultureInfo.CurrentCulture)
-            If TypeOf v Is Decimal Then Return CDec(v).ToString("C2", CultureInfo.CurrentCulture)
+            If TypeOf v Is Decimal OrElse TypeOf v Is Double Then Return CDec(v).ToString("C2", CultureInfo.CurrentCulture)
             Return Convert.ToString(v, CultureInfo.CurrentCulture).Trim()
         End Function
 

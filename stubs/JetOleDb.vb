@@ -1,6 +1,6 @@
 ' Stand-in for the Jet 4.0 OLE DB provider (System.Data.OleDb over an Access file), which cannot be
 ' had here. It hands the work on to SQLite through Mono.Data.Sqlite and gives the program's Jet SQL
-' its Jet meaning where SQLite differs: #date# literals, an alias after the table name of an Update
+' its Jet meaning where SQLite differs: #date# literals, Date(), an alias after the table name of an Update
 ' with qualified Set columns, SELECT @@IDENTITY, Year(), and "alias.column" names for a column that
 ' two tables of a Select * share.
 Imports System.Data
@@ -139,6 +139,7 @@ Namespace JetOleDb
             End If
             sql = Regex.Replace(sql, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
             sql = Regex.Replace(sql, "\bYear\s*\(", "0 + strftime('%Y', ", RegexOptions.IgnoreCase)
+            sql = Regex.Replace(sql, "\bDate\(\)", "datetime('now', 'localtime')", RegexOptions.IgnoreCase)
             cmd.CommandText = ExpandSelectStar(sql, conn)
             Return cmd
         End Function
