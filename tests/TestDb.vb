@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Each test starts on a fresh copy of the template database, connected the way modMain connects.
 ''' </summary>
