@@ -22,7 +22,7 @@ Public MustInherit Class TestDb
         Return modMain.gdb.ExecuteScalar(sql)
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         modMain.gdb.Close()
         Directory.Delete(Folder, True)
     End Sub
