@@ -28,6 +28,15 @@ Public Class Dialogs
         Return True
     End Function
 
+    ''' <summary>Types the answer into an input box and presses OK.</summary>
+    Public Shared Function InputBox(ByVal f As Form, ByVal answer As String) As Boolean
+        If f.GetType() IsNot GetType(Form) OrElse Not f.Controls.OfType(Of TextBox)().Any() Then Return False
+        Dim controls As List(Of Control) = f.Controls.Cast(Of Control)().ToList()
+        controls.OfType(Of TextBox)().First().Text = answer
+        controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+        Return True
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         _timer.Dispose()
     End Sub
