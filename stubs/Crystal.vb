@@ -121,8 +121,9 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Friend Function Sql() As String
             Dim where As New List(Of String)
+            Dim selected As String = Selection()
             If Value("Where") <> "" Then where.Add("(" & Value("Where") & ")")
-            If Selection().Trim() <> "" Then where.Add("(" & Selection() & ")")
+            If selected.Trim() <> "" Then where.Add("(" & selected & ")")
             Dim text As String = "Select " & Value("Fields") & " From " & Value("Tables")
             If where.Count > 0 Then text &= " Where " & String.Join(" and ", where)
             If Value("Group By") <> "" Then text &= " Group By " & Value("Group By")

@@ -61,13 +61,13 @@ Namespace JetOleDb
         End Sub
 
         Public Function ExecuteScalar() As Object
-            Using cmd As SqliteCommand = JetSql.ToSqlite(CommandText, _conn.Inner)
+            Using cmd As SqliteCommand = ToSqlite()
                 Return cmd.ExecuteScalar()
             End Using
         End Function
 
         Public Function ExecuteNonQuery() As Integer
-            Using cmd As SqliteCommand = JetSql.ToSqlite(CommandText, _conn.Inner)
+            Using cmd As SqliteCommand = ToSqlite()
                 Return cmd.ExecuteNonQuery()
             End Using
         End Function
