@@ -200,7 +200,7 @@ PROC_ERR:
                     .txtCity.Text = NoNullString(_owner.City)
                     .txtState.Text = NoNullString(_owner.State)
                     .cboZip.Text = NoNullString(_owner.Zip)
-                    If NoNullString(_owner.Phone) <> "" AndAlso (Len(NoNullString(_owner.Phone)) = 14) Then
+                    If NoNullString(_owner.Phone) <> "" Then
                         .txtPhone.Text = VB6.Format(NoNullString(_owner.Phone), "(###) ###-####")
                     End If
                     .txtOwnerID.Text = CStr(_owner.OwnerID)

@@ -73,6 +73,7 @@ L0:
         If gnRetVal = MsgBoxResult.Yes Then
             Dim strSQL As String = "Delete From Animals Where AnimalID = " & txtAnimalID.Text
             gdb.ExecuteNonQuery(strSQL)
+            _animal.Mode = "DELETED"
             Me.Close()
         End If
         Exit Sub

@@ -214,6 +214,7 @@ Namespace CrystalDecisions.Windows.Forms
             _text.ScrollBars = ScrollBars.Both
             _text.WordWrap = False
             _text.Font = New Drawing.Font(Drawing.FontFamily.GenericMonospace, 9)
+            _text.TabStop = False
             _text.Dock = DockStyle.Fill
             Controls.Add(_text)
         End Sub

@@ -53,7 +53,7 @@ Public Class OwnerAndPetTests
 
     <Fact>
     Public Sub EditOwner_LocksTheRecordWhileOpenAndSavesTheChange()
-        Dim o As New modMain.Owner With {.Mode = "EDIT", .OwnerID = 2, .LastName = "JONES", .FirstName = "BOB", .Address = "40 OAK AVE", .Zip = "62629"}
+        Dim o As New modMain.Owner With {.Mode = "EDIT", .OwnerID = 2, .LastName = "JONES", .FirstName = "BOB", .Address = "40 OAK AVE", .Zip = "62629", .Phone = "5559876543"}
         Dim frm As New frmOwner(o)
         frm.Show()
         Assert.Equal("Y", Scalar("Select EditMode From Owners Where OwnerID = 2"))
@@ -66,6 +66,7 @@ Public Class OwnerAndPetTests
         frm.txtAddress.Text = "41 OAK AVE"
         frm.cmdSave.PerformClick()
         Assert.Equal("41 OAK AVE", Scalar("Select Address From Owners Where OwnerID = 2"))
+        Assert.Equal("(555) 987-6543", Scalar("Select Phone From Owners Where OwnerID = 2"))
         Assert.Equal("N", Scalar("Select EditMode From Owners Where OwnerID = 2"))
     End Sub
 
@@ -125,6 +126,34 @@ Public Class OwnerAndPetTests
         Assert.Equal("$12.00", frm.lblTotalPaid.Text)
         Assert.Equal("BITES", Scalar("Select Comment From Animals Where AnimalID = 1"))
         Assert.Equal("N", Scalar("Select EditMode From Animals Where AnimalID = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletePetAndOwner_RemovesTheirNodesAndTheOwnersPets()
+        Dim frm As New frmMain()
+        frm.Show()
+        frm.txtSearchString.Text = "SMITH"
+        frm.cmdSearch.PerformClick()
+        Dim opened As New HashSet(Of Form)
+        ' Delete is clicked after the tick, so that the timer can answer the question it asks.
+        Dim answer As Func(Of Form, Boolean) = Function(f)
+                                                  If (TypeOf f Is frmPet OrElse TypeOf f Is frmOwner) AndAlso opened.Add(f) Then
+                                                      f.BeginInvoke(New Action(AddressOf DirectCast(f.Controls.Find("cmdDelete", True)(0), Button).PerformClick))
+                                                      Return True
+                                                  End If
+                                                  Return Dialogs.MessageBox(f, DialogResult.Yes)
+                                              End Function
+        Dim doubleClick As Reflection.MethodInfo = GetType(frmMain).GetMethod("tvMain_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Using answers As New Dialogs(answer)
+            frm.tvMain.SelectedNode = frm.tvMain.Nodes(0).Nodes(0)
+            doubleClick.Invoke(frm, {frm.tvMain, EventArgs.Empty})
+            Assert.Equal({"REX"}, frm.tvMain.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
+            frm.tvMain.SelectedNode = frm.tvMain.Nodes(0)
+            doubleClick.Invoke(frm, {frm.tvMain, EventArgs.Empty})
+        End Using
+        Assert.Equal(0, frm.tvMain.Nodes.Count)
+        Assert.Equal(0L, Scalar("Select count(*) From Animals Where OwnerID = 1"))
+        frm.Close()
     End Sub
 
     <Fact>

@@ -11,6 +11,8 @@ CREATE TABLE Animals (
   LicenseFee CURRENCY DEFAULT 0, LateFee CURRENCY DEFAULT 0, TotalPaid CURRENCY DEFAULT 0, VetID INTEGER,
   RabiesVaccination DATETIME, RabiesVaccinationExp DATETIME, VaccineManufacturer TEXT, VaccineSerialNum TEXT,
   Comment TEXT, MarkedForDeletion TEXT DEFAULT 'N', EditMode TEXT DEFAULT 'N');
+-- Deleting an owner deletes the owner's pets, as frmOwner tells the user.
+CREATE TRIGGER OwnersDeletePets AFTER DELETE ON Owners BEGIN DELETE FROM Animals WHERE OwnerID = old.OwnerID; END;
 CREATE TABLE ZipCodes (CityStateZipID INTEGER PRIMARY KEY, City TEXT, State TEXT, Zip TEXT);
 CREATE TABLE Veterinarians (VetID INTEGER PRIMARY KEY, VetName TEXT);
 CREATE TABLE SexTypesFeesAllocations (
