@@ -121,7 +121,7 @@ Public Class OwnerAndPetTests
         Assert.Equal("REX", frm.txtPetName.Text)
         Assert.Equal("MALE", frm.cboPetSexType.Text)
         Assert.Equal("N/A", frm.cboVet.Text)
-        Assert.Equal("12/31/2026", frm.lblLicenseExpDate.Text)
+        Assert.Equal("12/31/2099", frm.lblLicenseExpDate.Text)
         Assert.Equal("(555) 123-4567", frm.lblPhone.Text)
         Assert.Equal("$12.00", frm.lblTotalPaid.Text)
         Assert.Equal("BITES", Scalar("Select Comment From Animals Where AnimalID = 1"))

@@ -62,8 +62,10 @@ Public Class ReportTests
         Dim labels As String = Printed(Sub() frmMain.DefInstance.AddressLabels(False, "DOG"))
         Assert.Contains("SMITH", labels)
         Assert.Contains("1 record(s)", labels)
-        Dim dated As String = Printed(Sub() frmMain.DefInstance.AddressLabels(True, "DOG"))
-        Assert.Contains("12/31/2026", dated)
+        Assert.Contains("0 record(s)", Printed(Sub() frmMain.DefInstance.AddressLabels(True, "DOG")))
+        modMain.gdb.ExecuteNonQuery("Update Animals Set LicenseExp = #12/31/2020# Where Name = 'REX'")
+        Dim unlicensed As String = Printed(Sub() frmMain.DefInstance.AddressLabels(True, "DOG"))
+        Assert.Contains("12/31/2020", unlicensed) : Assert.Contains("SMITH", unlicensed)
         Assert.Contains("JONES", Printed(Sub() frmMain.DefInstance.AddressLabels(False, "CAT")))
     End Sub
 

@@ -39,7 +39,7 @@ Public Module Data
             "Insert Into Owners (LastName, FirstName, Address, CityStateZipID, Phone) Values ('JONES', 'BOB', '40 OAK AVE', 2, '5559876543')",
             "Insert Into SexTypesFeesAllocations (SexType, AnimalType, Fee, Split1, Split1Desc, Split2, Split2Desc) Values ('MALE', 'DOG', 10, 6, 'COUNTY', 4, 'TOWN')",
             "Insert Into SexTypesFeesAllocations (SexType, AnimalType, Fee) Values ('NEUTERED', 'CAT', 5)",
-            "Insert Into Animals (OwnerID, AnimalType, Name, Breed, SexID, TagNum, VetID, LicenseFee, LateFee, TotalPaid, LicenseDate, LicenseExp) Values (1, 'DOG', 'REX', 'BEAGLE', 1, 7, 1, 10, 2, 12, '2026-03-02 00:00:00', '2026-12-31 00:00:00')",
+            "Insert Into Animals (OwnerID, AnimalType, Name, Breed, SexID, TagNum, VetID, LicenseFee, LateFee, TotalPaid, LicenseDate, LicenseExp) Values (1, 'DOG', 'REX', 'BEAGLE', 1, 7, 1, 10, 2, 12, '2026-03-02 00:00:00', '2099-12-31 00:00:00')",
             "Insert Into Animals (OwnerID, AnimalType, Name, Breed, SexID, TagNum, VetID, LicenseFee, LateFee, TotalPaid, LicenseExp) Values (1, 'DOG', 'MAX', 'BOXER', 1, 8, 1, 10, 0, 10, '2025-12-31 00:00:00')",
             "Insert Into Animals (OwnerID, AnimalType, Name, SexID, TagNum, VetID, LicenseFee, TotalPaid) Values (2, 'CAT', 'TOM', 2, 7, 1, 5, 5)"}
             modMain.gdb.ExecuteNonQuery(sql)
