@@ -83,6 +83,7 @@ Friend Class frmMain
                 gnSetupErrorGotoTab = 0
                 Dim frm As New frmSystemSetup
                 frm.ShowDialog()
+                frm.Dispose()
             Else
                 Me.Text = String.Format("{0} - {1}  ({2})", Me.Text, CStr(rs("Municipality")), Me.GetType().Assembly.GetName.Version.ToString())
             End If
@@ -102,6 +103,7 @@ Friend Class frmMain
     Public Sub mnuBackup_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuBackup.Click
         Dim frm As New frmDBBackup
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Public Sub mnuExit_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Popup
@@ -123,6 +125,7 @@ Friend Class frmMain
     Public Sub mnuRestore_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuRestore.Click
         Dim frm As New frmDBRestore
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Public Sub mnuSetupDatabase_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSetupDatabase.Popup
@@ -131,6 +134,7 @@ Friend Class frmMain
     Public Sub mnuSetupDatabase_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSetupDatabase.Click
         Dim frm As New frmDBSetup
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Public Sub mnuSetupSystem_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSetupSystem.Popup
@@ -139,6 +143,7 @@ Friend Class frmMain
     Public Sub mnuSetupSystem_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSetupSystem.Click
         Dim frm As New frmSystemSetup
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Public Sub mnuVersion_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuVersion.Popup
@@ -240,12 +245,14 @@ Friend Class frmMain
         If e.Button Is tbbSetup Then
             Dim frm As New frmSystemSetup
             frm.ShowDialog()
+            frm.Dispose()
         ElseIf e.Button Is tbbOwner Then
             On Error Resume Next
             Dim o As New Owner
             o.Mode = "ADD"
             Dim frm As New frmOwner(o)
             frm.ShowDialog()
+            frm.Dispose()
         ElseIf e.Button Is tbbDog Then
             On Error Resume Next
             Dim a As New Animal
@@ -255,6 +262,7 @@ Friend Class frmMain
             gcAnimalType = "DOG"
             Dim frm As New frmPet(Nothing, a)
             frm.ShowDialog()
+            frm.Dispose()
         ElseIf e.Button Is tbbCat Then
             On Error Resume Next
             Dim a As New Animal
@@ -262,9 +270,11 @@ Friend Class frmMain
             gcAnimalType = "CAT"
             Dim frm As New frmPet(Nothing, a)
             frm.ShowDialog()
+            frm.Dispose()
         ElseIf e.Button Is tbbReport Then
             Dim frm As New frmReports
             frm.ShowDialog()
+            frm.Dispose()
         End If
         ToolBar1.Enabled = True
     End Sub
@@ -535,6 +545,7 @@ Friend Class frmMain
                     o.Zip = rs2("Zip").ToString
                     Dim frm As New frmOwner(o)
                     frm.ShowDialog()
+                    frm.Dispose()
                     ' /// See if the user deleted this Owner
                     If o.Mode = "DELETED" Then
                         tvMain.SelectedNode.Remove()
@@ -570,6 +581,7 @@ Friend Class frmMain
 
                     Dim frm As New frmPet(rs2, Animal)
                     frm.ShowDialog()
+                    frm.Dispose()
 
                     ' /// See if the user deleted this Animal
                     If Animal.Mode = "DELETED" Then
@@ -688,6 +700,7 @@ Friend Class frmMain
     Private Sub MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Dim rpt As New frmReports()
         rpt.ShowDialog()
+        rpt.Dispose()
     End Sub
 
     Private m_FirstActivation As Boolean = True

@@ -43,6 +43,7 @@ L0:
             tOwner.Mode = "ADD"
             Dim fOwner As New frmOwner(tOwner)
             fOwner.ShowDialog()
+            fOwner.Dispose()
             If tOwner.Mode = "SAVED" Then
                 With Me
                     Dim strSQL As String = "Select * From Owners O, ZipCodes Z Where O.CityStateZipID = Z.CityStateZipID and O.OwnerID = " & tOwner.OwnerID
@@ -87,6 +88,7 @@ L0:
         VetTable_Renamed.Mode = "ADD"
         Dim fVet As New frmAddEditVet()
         fVet.ShowDialog()
+        fVet.Dispose()
 
         If VetTable_Renamed.Mode = "SAVED" Then
             If Not VetExists(VetTable_Renamed.Name) Then
@@ -139,6 +141,7 @@ L0:
                 End If
                 Dim frmTagNumber As New frmNewTagNumber(Me)
                 frmTagNumber.ShowDialog()
+                frmTagNumber.Dispose()
                 If NewTagNum_Renamed.TagNumber <> "-1" Then
                     lblTagNum.Text = NewTagNum_Renamed.TagNumber
                     lblLicenseDate.Text = NewTagNum_Renamed.LicenseDate
@@ -579,6 +582,7 @@ L0:
         If OwnerTable.Rows.Count > 0 Then
             Dim fOwnerLst As New frmOwnerList(OwnerTable, _owner)
             fOwnerLst.ShowDialog()
+            fOwnerLst.Dispose()
             If _owner.Mode = "VALUESELECTED" Or _owner.Mode = "SAVED" Then
                 With Me
                     ' Get row from db

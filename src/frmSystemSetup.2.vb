@@ -192,6 +192,7 @@ ErrorHandler:
 		On Error Resume Next
 		Dim x As New frmAddEditSexTypeAllocation()
 		x.ShowDialog()
+		x.Dispose()
 		If SexTypeAllocation_Renamed.Mode = "SAVED" Then
 			itmX = New ListViewItem(SexTypeAllocation_Renamed.SexType)
 			itmX.SubItems.Add(modCusFunctions.NoNullString(SexTypeAllocation_Renamed.AnimalType))
@@ -241,6 +242,7 @@ ErrorHandler:
 			SexTypeAllocation_Renamed.Mode = "EDIT"
 			Dim x As New frmAddEditSexTypeAllocation()
 			x.ShowDialog()
+			x.Dispose()
 
 			' The dialog reports through the shared Mode field. Any value other than "SAVED"
 			' leaves the list unchanged.
@@ -316,6 +318,7 @@ ErrorHandler:
 		VetTable_Renamed.Mode = "ADD"
 		Dim x As New frmAddEditVet()
 		x.ShowDialog()
+		x.Dispose()
 		If VetTable_Renamed.Mode = "SAVED" Then
 			' The name is checked against the existing rows only after the dialog reports "SAVED".
 			' An exact-match name is rejected, and the list is left as it was.
@@ -350,6 +353,7 @@ ErrorHandler:
 				VetTable_Renamed.Mode = "EDIT"
 				Dim x As New frmAddEditVet()
 				x.ShowDialog()
+				x.Dispose()
 				If VetTable_Renamed.Mode = "SAVED" Then
 					itmX.Remove()
 					itmX = New ListViewItem(VetTable_Renamed.Name)
@@ -409,6 +413,7 @@ ErrorHandler:
 		ZipTable_Renamed.Mode = "ADD"
 		Dim x As New frmAddEditZip()
 		x.ShowDialog()
+		x.Dispose()
 		If ZipTable_Renamed.Mode = "SAVED" Then
 			' The columns are City, State, Zip in that order. The edit handler reads State and Zip
 			' back by index 1 and 2.
@@ -436,6 +441,7 @@ ErrorHandler:
 			ZipTable_Renamed.Mode = "EDIT"
 			Dim x As New frmAddEditZip()
 			x.ShowDialog()
+			x.Dispose()
 			If ZipTable_Renamed.Mode = "SAVED" Then
 				itmX.Remove()
 				' The new item is built without a tag unless the old one had a key. This keeps

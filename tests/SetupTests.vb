@@ -111,7 +111,7 @@ Public Class SetupTests
         End Using
         Assert.Equal(0L, Scalar("Select count(*) From Animals Where CheckNum <> ''"))
         Assert.Equal("REX TOM", String.Join(" ", modMain.gdb.SelectTable("Select Name From Animals Where TagNum <> 0 Order By Name").Rows.Cast(Of DataRow)().Select(Function(r) r(0))))
-        Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.Yes) OrElse Dialogs.InputBox(f, "2026"))
+        Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.Yes) OrElse Dialogs.InputBox(f, "2099"))
             frm.cmdDeleteAllDogsForYearYYYY.PerformClick()
             frm.cmdDeleteAllMarkedForDeletion.PerformClick()
         End Using
