@@ -5,5 +5,7 @@ set -e
 cd "$(dirname "$0")"
 dotnet build src/PetLicensing.vbproj > /dev/null
 export PUBLIC="${PUBLIC:-$HOME/Public}"
+# Backup and Restore offer the desktop folder, which a bare X session does not have.
+mkdir -p "$HOME/Desktop"
 cd src/bin/Debug/net48
 MONO_IOMAP=all LANG=en_US.UTF-8 exec mono PetLicensing.exe
