@@ -100,6 +100,45 @@ Public Class OwnerAndPetTests
         Assert.DoesNotContain("REX", printed.ToString())
     End Sub
 
+    <Fact>
+    Public Sub LicenseExpiry_IsThisYearEndUntilNovember20ThenNextYearEnd()
+        modMain.gcAnimalType = "CAT"
+        modMain.glPreviewReceipt = False
+        For Each licensed As Date In {#11/19/2026#, #11/20/2026#}
+            Dim frm As New frmPet(Nothing, New modMain.Animal With {.Mode = "ADD"})
+            frm.Show()
+            frm.cmdSave.Enabled = True
+            frm.txtOwnerID.Text = "2"
+            frm.txtPetName.Text = "CAT" & licensed.Day
+            Using answers As New Dialogs(Function(f)
+                                             Dim tags As frmNewTagNumber = TryCast(f, frmNewTagNumber)
+                                             If tags Is Nothing OrElse Not tags.cmdSave.CanSelect Then Return False
+                                             tags.dtLicenseDate.Value = licensed
+                                             Return Click(tags.cmdSave)
+                                         End Function)
+                frm.cmdSave.PerformClick()
+            End Using
+            frm.Close()
+        Next
+        Assert.Equal(#12/31/2026#, CDate(Scalar("Select LicenseExp From Animals Where Name = 'CAT19'")))
+        Assert.Equal(#12/31/2027#, CDate(Scalar("Select LicenseExp From Animals Where Name = 'CAT20'")))
+    End Sub
+
+    <Fact>
+    Public Sub IDExistsOnce_RefusesAnEmptyResultAndARepeatedID()
+        Dim rs As New DataTable()
+        rs.Columns.Add("OwnerID", GetType(Integer))
+        Dim frm As New frmMain()
+        Dim method As Reflection.MethodInfo = GetType(frmMain).GetMethod("IDExistsOnce", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim existsOnce As Func(Of Integer, Boolean) = Function(id) CBool(method.Invoke(frm, New Object() {id, rs, "OwnerID"}))
+        Assert.False(existsOnce(4))
+        For Each id As Integer In {4, 7, 4}
+            rs.Rows.Add(id)
+        Next
+        Assert.False(existsOnce(4))
+        Assert.True(existsOnce(7))
+    End Sub
+
     Private Shared Function Click(ByVal b As Button) As Boolean
         b.PerformClick()
         Return True
