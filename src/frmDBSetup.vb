@@ -11,7 +11,7 @@ Friend Class frmDBSetup
 
         ' The template ships under the Data folder beside the program, so a path there is refused.
         ' An empty path fails this test and falls through to the empty check.
-        If strPath.StartsWith(Application.StartupPath.TrimEnd(System.IO.Path.DirectorySeparatorChar) & "\Data") Then
+        If strPath.Replace("/"c, "\"c).StartsWith(Application.StartupPath.TrimEnd(System.IO.Path.DirectorySeparatorChar).Replace("/"c, "\"c) & "\Data") Then
             MessageBox.Show("This directory is for support purposes only.  Please use a different path.", "Unsupported Path")
         ElseIf String.IsNullOrEmpty(txtDatabasePath.Text) Then
             MessageBox.Show("There is no database selected.  Please select a data path.")
@@ -89,7 +89,7 @@ Friend Class frmDBSetup
             If newPath.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim tempPath As String = String.Format("{0}\Data\PetLicensing.mdb", System.AppDomain.CurrentDomain.BaseDirectory.TrimEnd(System.IO.Path.DirectorySeparatorChar))
 
-                System.IO.File.Copy(tempPath, String.Format("{0}\PetLicensing.mdb", newPath.SelectedPath.TrimEnd(System.IO.Path.DirectorySeparatorChar), True))
+                System.IO.File.Copy(tempPath, String.Format("{0}\PetLicensing.mdb", newPath.SelectedPath.TrimEnd(System.IO.Path.DirectorySeparatorChar)), True)
 
                 txtDatabasePath.Text = String.Format("{0}\PetLicensing.mdb", newPath.SelectedPath.TrimEnd(System.IO.Path.DirectorySeparatorChar))
             End If

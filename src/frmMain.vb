@@ -461,7 +461,7 @@ Friend Class frmMain
         ' /// It stores a NodeData object which has the ID and the NodeDataType
         ' /// The object is set as the tag for the TreeNode, so that it can be used to decide how to react when the user double clicks on the node.
 
-        If tvMain.Nodes.Count > 0 Then
+        If tvMain.SelectedNode IsNot Nothing Then
 
             tn = tvMain.SelectedNode
             nd = DirectCast(tn.Tag, NodeData)

@@ -137,9 +137,9 @@ PROC_ERR:
 
                 upd = gdb.SelectUpdateable("Select * From Owners Where 1=2", "OwnerID")
                 dr = upd.NewRow()
-                dr.Item("LastName") = Trim(txtLastName.Text)
-                dr.Item("FirstName") = Trim(txtFirstName.Text)
-                dr.Item("Address") = Trim(txtAddress.Text)
+                dr.Item("LastName") = Replace(Trim(txtLastName.Text), "''", "'")
+                dr.Item("FirstName") = Replace(Trim(txtFirstName.Text), "''", "'")
+                dr.Item("Address") = Replace(Trim(txtAddress.Text), "''", "'")
                 dr.Item("CityStateZipID") = CType(cboZip.SelectedItem, VB6.ListBoxItem).ItemData
                 dr.Item("Phone") = Trim(txtPhone.Text)
                 dr.Item("EditMode") = "N"

@@ -16,7 +16,7 @@ Module modRestore
             End If
 
             ' Closes the connection before copying over the live file. Afterwards it reopens the
-            ' connection and reloads the tree.
+            ' connection and reloads the tree; a failed copy reopens the program's own database.
             gdb.Close()
             FileCopy(source, gcPathToDatabase)
             SetupAndOpenConnection()
@@ -26,6 +26,7 @@ Module modRestore
 
         Catch ex As Exception
             MsgBox("Error while attempting to restore database.  Please contact support.", MsgBoxStyle.OkOnly, "Restore Database Message")
+            SetupAndOpenConnection()
             Restore = False
 
         End Try

@@ -1,9 +1,10 @@
 ' Stand-in for Crystal Reports (CrystalDecisions.*), a report renderer that cannot be had here. A
 ' report definition is a plain text file of "Key: value" lines (Title, Tables, Fields, Where,
-' Group By, Order By, Totals; Layout: Record puts each field on a line of its own). The report
-' reads its rows through the Jet stand-in from the database file that ApplyLogOnInfo names,
-' narrowed by RecordSelectionFormula, and renders them as text: the printer, a device, gets that
-' text on standard output; the viewer shows it.
+' Group By, Order By, Totals; Layout: Record puts each field on a line of its own; Parameters names
+' the values the user is asked for, which Where reads as {?Name}). The report reads its rows through
+' the Jet stand-in from the database file that ApplyLogOnInfo names, narrowed by
+' RecordSelectionFormula, and renders them as text: the printer, a device, gets that text on
+' standard output; the viewer shows it.
 Imports System.ComponentModel
 Imports System.Data
 Imports System.Globalization
@@ -11,6 +12,7 @@ Imports System.IO
 Imports System.Text
 Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
+Imports Mono.Data.Sqlite
 
 Namespace CrystalDecisions.Shared
     Public Class ConnectionInfo
@@ -80,6 +82,20 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Public ReadOnly ParameterFields As New List(Of CrystalDecisions.Shared.IParameterField)
     End Class
 
+    ''' <summary>
+    ''' A value the report asks the user for: TagRange (first and last tag number), DateRange (first
+    ''' and last date) or Date (one date). Where reads a range as "field in {?Name}", a date as {?Name}.
+    ''' </summary>
+    Friend Class ParameterField
+        Implements CrystalDecisions.Shared.IParameterField
+        Friend ReadOnly Name As String
+        Friend Values As New List(Of Object)
+
+        Friend Sub New(ByVal name As String)
+            Me.Name = name
+        End Sub
+    End Class
+
     Public Class ReportDocument
         Inherits Component
 
@@ -106,7 +122,34 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Database.Tables.Add(New Table(words(0)))
                 _aliases(words(0)) = words(words.Length - 1)
             Next
+            For Each name As String In Value("Parameters").Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
+                DataDefinition.ParameterFields.Add(New ParameterField(name.Trim()))
+            Next
         End Sub
+
+        ''' <summary>Asks the user for each parameter value not given yet; False when a prompt is cancelled.</summary>
+        Private Function AskParameters() As Boolean
+            For Each p As ParameterField In DataDefinition.ParameterFields
+                If p.Values.Count > 0 Then Continue For
+                Dim isTag As Boolean = p.Name.StartsWith("Tag")
+                Dim what As String = If(isTag, "tag number", "date")
+                Dim values As New List(Of Object)
+                For Each prompt As String In If(p.Name.EndsWith("Range"), {"first " & what, "last " & what}, {what})
+                    Dim v As Object = Nothing
+                    Do
+                        Dim answer As String = Interaction.InputBox("Enter the " & prompt, Value("Title"))
+                        If answer = "" Then Return False
+                        Dim tag As Long, day As Date
+                        If isTag AndAlso Long.TryParse(answer.Trim(), tag) Then v = tag
+                        If Not isTag AndAlso Date.TryParse(answer, CultureInfo.CurrentCulture, DateTimeStyles.None, day) Then v = day.Date
+                        If v Is Nothing Then MsgBox("""" & answer & """ is not a " & what & ".", MsgBoxStyle.Exclamation, Value("Title"))
+                    Loop While v Is Nothing
+                    values.Add(v)
+                Next
+                p.Values = values
+            Next
+            Return True
+        End Function
 
         Private Function Value(ByVal key As String) As String
             Dim v As String = Nothing
@@ -122,7 +165,9 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Friend Function Sql() As String
             Dim where As New List(Of String)
             Dim selected As String = Selection()
-            If Value("Where") <> "" Then where.Add("(" & Value("Where") & ")")
+            Dim condition As String = Regex.Replace(Value("Where"), "\bin\s+\{\?(\w+)\}", "between @${1}0 and @${1}1", RegexOptions.IgnoreCase)
+            condition = Regex.Replace(condition, "\{\?(\w+)\}", "@${1}0")
+            If condition <> "" Then where.Add("(" & condition & ")")
             If selected.Trim() <> "" Then where.Add("(" & selected & ")")
             Dim text As String = "Select " & Value("Fields") & " From " & Value("Tables")
             If where.Count > 0 Then text &= " Where " & String.Join(" and ", where)
@@ -131,15 +176,22 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Return text
         End Function
 
-        ''' <summary>The report as text: title, a header, one line a record, the count and totals.</summary>
+        ''' <summary>The report as text: title, a header, one line a record, the count and totals; Nothing when a parameter prompt is cancelled.</summary>
         Friend Function RenderText() As String
+            If Not AskParameters() Then Return Nothing
             Dim conn As New JetOleDb.OleDbConnection("Data Source=" & Database.Tables(0).DatabaseName)
             Dim data As New DataSet()
             conn.Open()
             Try
                 Dim cmd As JetOleDb.OleDbCommand = conn.CreateCommand()
                 cmd.CommandText = Sql()
-                Call New JetOleDb.OleDbDataAdapter(cmd).Fill(data)
+                Dim adapter As New JetOleDb.OleDbDataAdapter(cmd)
+                For Each p As ParameterField In DataDefinition.ParameterFields
+                    For i As Integer = 0 To p.Values.Count - 1
+                        adapter.Inner.SelectCommand.Parameters.Add(New SqliteParameter("@" & p.Name & i, p.Values(i)))
+                    Next
+                Next
+                adapter.Fill(data)
             Finally
                 conn.Close()
             End Try
@@ -183,6 +235,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         ''' <summary>The printer is a device: its stand-in writes each copy to standard output.</summary>
         Public Sub PrintToPrinter(ByVal copies As Integer, ByVal collated As Boolean, ByVal startPage As Integer, ByVal endPage As Integer)
             Dim text As String = RenderText()
+            If text Is Nothing Then Return
             For i As Integer = 1 To copies
                 Console.WriteLine("=== Printer: " & If(PrintOptions.PrinterName = "", "(default)", PrintOptions.PrinterName) & " ===")
                 Console.Write(text)
@@ -225,7 +278,14 @@ Namespace CrystalDecisions.Windows.Forms
             End Get
             Set(ByVal value As Object)
                 _source = value
-                _text.Text = DirectCast(value, CrystalDecisions.CrystalReports.Engine.ReportDocument).RenderText().Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf)
+                Dim text As String = DirectCast(value, CrystalDecisions.CrystalReports.Engine.ReportDocument).RenderText()
+                ' A parameter prompt cancelled: the viewer's modal form ends with nothing shown.
+                If text Is Nothing Then
+                    FindForm().DialogResult = DialogResult.Cancel
+                    Return
+                End If
+                _text.Text = text.Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf)
+
             End Set
         End Property
     End Class

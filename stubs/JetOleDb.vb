@@ -1,8 +1,8 @@
 ' Stand-in for the Jet 4.0 OLE DB provider (System.Data.OleDb over an Access file), which cannot be
 ' had here. It hands the work on to SQLite through Mono.Data.Sqlite and gives the program's Jet SQL
 ' its Jet meaning where SQLite differs: #date# literals, Date(), an alias after the table name of an Update
-' with qualified Set columns, SELECT @@IDENTITY, Year(), and "alias.column" names for a column that
-' two tables of a Select * share.
+' with qualified Set columns, SELECT @@IDENTITY, Year(), Mid(), Val(), and "alias.column" names for a
+' column that two tables of a Select * share.
 Imports System.Data
 Imports System.Data.Common
 Imports System.Globalization
@@ -139,7 +139,10 @@ Namespace JetOleDb
             End If
             sql = Regex.Replace(sql, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
             sql = Regex.Replace(sql, "\bYear\s*\(", "0 + strftime('%Y', ", RegexOptions.IgnoreCase)
-            sql = Regex.Replace(sql, "\bDate\(\)", "datetime('now', 'localtime')", RegexOptions.IgnoreCase)
+            sql = Regex.Replace(sql, "\bMid\s*\(", "substr(", RegexOptions.IgnoreCase)
+            ' SQLite reads a text's leading number when it adds to it, as Val does.
+            sql = Regex.Replace(sql, "\bVal\s*\(", "0 + (", RegexOptions.IgnoreCase)
+            sql = Regex.Replace(sql, "\bDate\(\)", "datetime('now', 'localtime', 'start of day')", RegexOptions.IgnoreCase)
             cmd.CommandText = ExpandSelectStar(sql, conn)
             Return cmd
         End Function

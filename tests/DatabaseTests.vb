@@ -1,3 +1,5 @@
+Imports System.Windows.Forms
+
 ''' <summary>Start-up, the connection and the Jet rules the data layer rests on.</summary>
 Public Class DatabaseTests
     Inherits TestDb
@@ -50,7 +52,7 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub DateLiteralsAndYear_KeepTheirJetMeaning()
+    Public Sub DateLiteralsYearAndDate_KeepTheirJetMeaning()
         For Each d As Date In {#12/31/2025#, #12/31/2026#}
             modMain.gdb.ExecuteNonQuery("Insert Into Animals (AnimalType, Name, LicenseExp) Values ('CAT', 'Tom', " & Db.ToSql(d) & ")")
         Next
@@ -58,7 +60,25 @@ Public Class DatabaseTests
         modMain.gdb.ExecuteNonQuery("Delete From Animals Where AnimalType = 'CAT' and Year(LicenseExp) = 2025; ")
         Assert.Equal(1L, Scalar("Select count(*) From Animals"))
         Assert.Equal(1L, Scalar("Select count(*) From Animals Where LicenseExp > #1/1/2026#"))
+        modMain.gdb.ExecuteNonQuery("Update Animals Set LicenseExp = " & Db.ToSql(Today))
+        Assert.Equal(0L, Scalar("Select count(*) From Animals Where LicenseExp < Date()"))
     End Sub
+
+    <Fact>
+    Public Sub DatabaseOptions_RefuseTheTemplateFolderInEitherSpelling()
+        For Each folder As String In {Application.StartupPath & "/Data/", Application.StartupPath.Replace("/"c, "\"c) & "\Data\"}
+            Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.OK))
+                Dim frm As New frmDBSetup()
+                frm.Show()
+                frm.txtDatabasePath.Text = folder & "PetLicensing.mdb"
+                frm.btnOK.PerformClick()
+                Assert.Contains("This directory is for support purposes only", String.Join(" ", answers.Seen))
+                frm.Close()
+            End Using
+        Next
+        Assert.Equal(Path.Combine(Folder, "PetLicensing.mdb"), modMain.gcPathToDatabase)
+    End Sub
+
 
     <Fact>
     Public Sub SelectStarOverSeveralTables_NamesSharedColumnsByAlias()

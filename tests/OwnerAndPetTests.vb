@@ -32,17 +32,18 @@ Public Class OwnerAndPetTests
         Dim o As New modMain.Owner With {.Mode = "ADD"}
         Dim frm As New frmOwner(o)
         frm.Show()
-        frm.txtLastName.Text = "BROWN" : frm.txtFirstName.Text = "CARL" : frm.txtAddress.Text = "3 PINE RD"
+        frm.txtLastName.Text = "O'BRIEN" : frm.txtFirstName.Text = "CARL" : frm.txtAddress.Text = "3 ST. MARY'S RD"
         frm.cmdSave.PerformClick()
         Assert.Equal("SAVED", o.Mode)
         Assert.Equal(3, o.OwnerID)
+        Assert.Equal("O'BRIEN 3 ST. MARY'S RD", Scalar("Select LastName || ' ' || Address From Owners Where OwnerID = 3"))
         Assert.Equal("SPRINGFIELD", Scalar("Select City From Owners O, ZipCodes Z Where O.CityStateZipID = Z.CityStateZipID and O.OwnerID = 3"))
 
         Dim again As New modMain.Owner With {.Mode = "ADD"}
         Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.Yes))
             frm = New frmOwner(again)
             frm.Show()
-            frm.txtLastName.Text = "BROWN" : frm.txtFirstName.Text = "CARL" : frm.txtAddress.Text = "3 PINE RD" : frm.txtPhone.Text = "5550001111"
+            frm.txtLastName.Text = "O'BRIEN" : frm.txtFirstName.Text = "CARL" : frm.txtAddress.Text = "3 ST. MARY'S RD" : frm.txtPhone.Text = "5550001111"
             frm.cmdSave.PerformClick()
             Assert.Contains(answers.Seen, Function(s) s.Contains("This name already exists, replace?"))
         End Using
@@ -184,9 +185,9 @@ Public Class OwnerAndPetTests
                                               End Function
         Dim doubleClick As Reflection.MethodInfo = GetType(frmMain).GetMethod("tvMain_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Using answers As New Dialogs(answer)
-            frm.tvMain.SelectedNode = frm.tvMain.Nodes(0).Nodes(0)
+            frm.tvMain.SelectedNode = frm.tvMain.Nodes(0).Nodes(1)
             doubleClick.Invoke(frm, {frm.tvMain, EventArgs.Empty})
-            Assert.Equal({"REX"}, frm.tvMain.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
+            Assert.Equal({"MAX"}, frm.tvMain.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
             frm.tvMain.SelectedNode = frm.tvMain.Nodes(0)
             doubleClick.Invoke(frm, {frm.tvMain, EventArgs.Empty})
         End Using

@@ -120,13 +120,14 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub BackupAndRestore_CopyTheDatabaseAndReconnect()
+    Public Sub BackupAndRestore_CopyTheDatabaseAndReconnectAfterAFailure()
         Dim backup As String = Path.Combine(Folder, "backup.mdb")
         Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.OK))
             Assert.True(modBackup.Backup(backup))
             modMain.gdb.ExecuteNonQuery("Delete From Owners")
             Assert.True(modRestore.Restore(backup))
             Assert.Contains(answers.Seen, Function(s) s.EndsWith("Backup Successful!"))
+            Assert.False(modRestore.Restore(Path.Combine(Folder, "missing.mdb")))
         End Using
         Assert.Equal(2L, Scalar("Select count(*) From Owners"))
         Assert.Equal(ConnectionState.Open, modMain.gdb.State)
