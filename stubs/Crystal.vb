@@ -285,7 +285,6 @@ Namespace CrystalDecisions.Windows.Forms
                     Return
                 End If
                 _text.Text = text.Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf)
-
             End Set
         End Property
     End Class
