@@ -139,8 +139,9 @@ Public Class Db
 	End Function
 	
 	Public Shared Function ToSql(value As Date) As String
-		' Access date literals are wrapped in # rather than quotes.
-		Return "#" + value.ToString + "#"
+		' Access date literals are wrapped in # rather than quotes and read month first, whatever the
+		' regional settings.
+		Return "#" + value.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) + "#"
 	End Function
 	
 	Public Shared Function ToSql(value As String) As String
@@ -152,7 +153,7 @@ Public Class Db
 		' Boxed dates get the same # form as the Date overload. Everything else, numbers included,
 		' is quoted as text.
 		If TypeOf value Is DateTime Then
-			Return "#" + value.ToString + "#"
+			Return ToSql(CDate(value))
 		Else
 			Return "'" + value.ToString.Replace("'", "''") + "'"
 		End If

@@ -193,7 +193,7 @@ Friend Class frmMain
                 Else
                     ' The expiry date goes in between # delimiters as a date literal. Null dates
                     ' take the insert without a LicenseExp column.
-                    gdb.ExecuteNonQuery("Insert Into NoDuplicateNamesForAddressLabels (FirstName, LastName, Address, CityStateZip, LicenseExp) Values (" & Db.ToSql(rs2("FirstName")) & ", " & Db.ToSql(rs2("LastName")) & ", " & Db.ToSql(rs2("Address")) & ", " & Db.ToSql(CityState) & ", #" & rs2("LicenseExp").ToString & "#);")
+                    gdb.ExecuteNonQuery("Insert Into NoDuplicateNamesForAddressLabels (FirstName, LastName, Address, CityStateZip, LicenseExp) Values (" & Db.ToSql(rs2("FirstName")) & ", " & Db.ToSql(rs2("LastName")) & ", " & Db.ToSql(rs2("Address")) & ", " & Db.ToSql(CityState) & ", " & Db.ToSql(rs2("LicenseExp")) & ");")
                 End If
             End If
             PrevOwnerID = rs2("OwnerID")
@@ -308,9 +308,9 @@ Friend Class frmMain
             Call LoadTree()
             Call ExpandTree()
 
-            cmdSearch.Enabled = True
             tvMain.Focus()
         Finally
+            cmdSearch.Enabled = True
             Cursor.Current = System.Windows.Forms.Cursors.Default
         End Try
     End Sub
@@ -326,7 +326,7 @@ Friend Class frmMain
         ElseIf optOwnerStreetName.Checked Then
             SqlString = "Select * From Owners Where Address Like '%" & Replace(Trim(txtSearchString.Text), "'", "''") & "%' Order By LastName, FirstName;"
         ElseIf optDogTagNumber.Checked Then
-            SqlString = "Select A.AnimalID, A.Name, A.TagNum, A.AnimalType From Animals A Where A.TagNum = " & Trim(txtSearchString.Text) & " Order By A.Name;"
+            SqlString = "Select A.AnimalID, A.Name, A.TagNum, A.AnimalType From Animals A Where A.TagNum = " & CDbl(Trim(txtSearchString.Text)) & " Order By A.Name;"
         ElseIf optDogBreed.Checked Then
             SqlString = "Select A.AnimalID, A.Name, A.TagNum, A.AnimalType From Animals A Where A.Breed Like '" & Replace(Trim(txtSearchString.Text), "'", "''") & "%' Order By A.Name;"
         End If

@@ -23,10 +23,10 @@ Friend Class frmNewTagNumber
         On Error GoTo ErrHandler
 
         If DataIsValid() Then
-            ' CInt rounds decimals, so "12.5" is checked as 12. Values beyond Integer range
-            ' overflow into ErrHandler.
+            ' CInt rounds decimals, so "12.5" is checked and kept as 12. Values beyond Integer
+            ' range overflow into ErrHandler.
             If Not TagNumberExists(CInt(Trim(txtNextTagNumber.Text))) Then
-                NewTagNum_Renamed.TagNumber = Trim(txtNextTagNumber.Text)
+                NewTagNum_Renamed.TagNumber = CStr(CInt(Trim(txtNextTagNumber.Text)))
                 NewTagNum_Renamed.LicenseDate = dtLicenseDate.Value.ToString()
                 NewTagNum_Renamed.LateFee = txtLateFee.Text
                 ' A count over 32767 overflows here after the other fields are already set,
@@ -114,13 +114,16 @@ ErrHandler:
             On Error Resume Next
             Dim dteFromDate As String
             Dim dteToDate As String
+            Dim InWindow As Boolean
 
             ' These strings are month/day/year and are read by CDate under the current
-            ' culture. A window crossing year end, such as 11/1 to 2/28, never matches.
+            ' culture. A window crossing year end, such as 11/1 to 2/28, never matches, and a date
+            ' that does not convert skips the assignment, so InWindow stays False.
             dteFromDate = Trim(row.Item("FromMonth").ToString) & "/" & Trim(row.Item("FromDay").ToString) & "/" & Year(Today)
             dteToDate = Trim(row.Item("ToMonth").ToString) & "/" & Trim(row.Item("ToDay").ToString) & "/" & Year(Today)
 
-            If Today >= CDate(dteFromDate) And Today <= CDate(dteToDate) Then
+            InWindow = Today >= CDate(dteFromDate) And Today <= CDate(dteToDate)
+            If InWindow Then
                 txtLateFee.Text = FormatCurrency(row.Item("LateFee"), 2)
             Else
                 txtLateFee.Text = _parent.txtLateFee.Text

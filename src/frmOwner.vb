@@ -88,20 +88,14 @@ PROC_ERR:
         Dim dr As DataRow
         Dim upd As DataUpdater
 
-        AllowZipComboClick = False
-
         If Trim(txtFirstName.Text) = "" Or Trim(txtLastName.Text) = "" Or Trim(txtAddress.Text) = "" Then
             gnRetVal = MsgBox("You must enter a first name, last name, and address", MsgBoxStyle.Information, gcProjectName)
             Exit Sub
         End If
 
-        txtLastName.Text = Replace(txtLastName.Text, "'", "''")
-        txtFirstName.Text = Replace(txtFirstName.Text, "'", "''")
-        txtAddress.Text = Replace(txtAddress.Text, "'", "''")
-        txtCity.Text = Replace(txtCity.Text, "'", "''")
         If _owner.Mode = "ADD" Then
 
-            sSQL = "Select count(*) From Owners O " & "Where O.LastName = '" & Trim(txtLastName.Text) & "' and O.FirstName = '" & Trim(txtFirstName.Text) & "' and O.Address = '" & Trim(txtAddress.Text) & "';"
+            sSQL = "Select count(*) From Owners O " & "Where O.LastName = " & Db.ToSql(Trim(txtLastName.Text)) & " and O.FirstName = " & Db.ToSql(Trim(txtFirstName.Text)) & " and O.Address = " & Db.ToSql(Trim(txtAddress.Text)) & ";"
             nCount = gdb.SelectInteger(sSQL)
 
             If nCount = 1 Then
@@ -111,16 +105,16 @@ PROC_ERR:
                 If gnRetVal = MsgBoxResult.Yes Then
 
                     sSQL = "Update Owners O Set "
-                    sSQL = sSQL & "O.LastName = '" & Trim(txtLastName.Text) & "', "
-                    sSQL = sSQL & "O.FirstName = '" & Trim(txtFirstName.Text) & "', "
-                    sSQL = sSQL & "O.Address = '" & Trim(txtAddress.Text) & "', "
+                    sSQL = sSQL & "O.LastName = " & Db.ToSql(Trim(txtLastName.Text)) & ", "
+                    sSQL = sSQL & "O.FirstName = " & Db.ToSql(Trim(txtFirstName.Text)) & ", "
+                    sSQL = sSQL & "O.Address = " & Db.ToSql(Trim(txtAddress.Text)) & ", "
                     sSQL = sSQL & "O.CityStateZipID = " & CStr(CType(cboZip.SelectedItem, VB6.ListBoxItem).ItemData) & ", "
                     sSQL = sSQL & "O.Phone = '" & Replace(VB6.Format(Trim(txtPhone.Text), "(###) ###-####"), "'", "''") & "', "
 
-                    sSQL = sSQL & "O.EditMode = 'N' " & "Where O.LastName = '" & Trim(txtLastName.Text) & "' and O.FirstName = '" & Trim(txtFirstName.Text) & "';"
+                    sSQL = sSQL & "O.EditMode = 'N' " & "Where O.LastName = " & Db.ToSql(Trim(txtLastName.Text)) & " and O.FirstName = " & Db.ToSql(Trim(txtFirstName.Text)) & " and O.Address = " & Db.ToSql(Trim(txtAddress.Text)) & ";"
                     gdb.ExecuteNonQuery(sSQL)
 
-                    sSQL = "Select OwnerID From Owners " & "Where LastName = '" & Trim(txtLastName.Text) & "' and FirstName = '" & Trim(txtFirstName.Text) & "' and Address = '" & Trim(txtAddress.Text) & "';"
+                    sSQL = "Select OwnerID From Owners " & "Where LastName = " & Db.ToSql(Trim(txtLastName.Text)) & " and FirstName = " & Db.ToSql(Trim(txtFirstName.Text)) & " and Address = " & Db.ToSql(Trim(txtAddress.Text)) & ";"
                     txtOwnerID.Text = gdb.SelectInteger(sSQL).ToString()
 
                 Else
@@ -132,14 +126,15 @@ PROC_ERR:
             ElseIf nCount > 1 Then
 
                 gnRetVal = MsgBox("This name already exists " & nCount & " times.  Check the names and delete duplicates.", MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, gcProjectName)
+                Exit Sub
 
             ElseIf nCount = 0 Then
 
                 upd = gdb.SelectUpdateable("Select * From Owners Where 1=2", "OwnerID")
                 dr = upd.NewRow()
-                dr.Item("LastName") = Replace(Trim(txtLastName.Text), "''", "'")
-                dr.Item("FirstName") = Replace(Trim(txtFirstName.Text), "''", "'")
-                dr.Item("Address") = Replace(Trim(txtAddress.Text), "''", "'")
+                dr.Item("LastName") = Trim(txtLastName.Text)
+                dr.Item("FirstName") = Trim(txtFirstName.Text)
+                dr.Item("Address") = Trim(txtAddress.Text)
                 dr.Item("CityStateZipID") = CType(cboZip.SelectedItem, VB6.ListBoxItem).ItemData
                 dr.Item("Phone") = Trim(txtPhone.Text)
                 dr.Item("EditMode") = "N"
@@ -153,9 +148,9 @@ PROC_ERR:
         ElseIf _owner.Mode = "EDIT" Then
 
             sSQL = "Update Owners O Set "
-            sSQL = sSQL & "O.LastName = '" & Trim(txtLastName.Text) & "', "
-            sSQL = sSQL & "O.FirstName = '" & Trim(txtFirstName.Text) & "', "
-            sSQL = sSQL & "O.Address = '" & Trim(txtAddress.Text) & "', "
+            sSQL = sSQL & "O.LastName = " & Db.ToSql(Trim(txtLastName.Text)) & ", "
+            sSQL = sSQL & "O.FirstName = " & Db.ToSql(Trim(txtFirstName.Text)) & ", "
+            sSQL = sSQL & "O.Address = " & Db.ToSql(Trim(txtAddress.Text)) & ", "
             sSQL = sSQL & "O.CityStateZipID = " & CStr(CType(cboZip.SelectedItem, VB6.ListBoxItem).ItemData) & ", "
             sSQL = sSQL & "O.Phone = '" & Replace(Trim(txtPhone.Text), "'", "''") & "' "
             sSQL = sSQL & "Where O.OwnerID = " & Trim(txtOwnerID.Text)
@@ -167,6 +162,7 @@ PROC_ERR:
         Else
             _owner.OwnerID = -1
         End If
+        AllowZipComboClick = False
         _owner.Mode = "SAVED"
         Me.Close()
         AllowZipComboClick = True

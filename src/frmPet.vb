@@ -509,7 +509,7 @@ L0:
         TempRow = gdb.SelectRow(SqlString)
 
         If TempRow("Locked") = "Y" Then
-            TagTableInUse = False
+            TagTableInUse = True
         Else
             TagTableInUse = False
         End If

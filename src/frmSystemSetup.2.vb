@@ -51,7 +51,7 @@ Partial Friend Class frmSystemSetup
 				If IsNumeric(strVal) = True Then
 					' The comparison is inclusive, so entering 500 clears tag 500 and every higher
 					' cat tag. Cleared tags are set to 0, not left empty.
-					strSQL = "Update Animals Set TagNum = 0 Where AnimalType = 'CAT' and TagNum >= " & strVal & "; "
+					strSQL = "Update Animals Set TagNum = 0 Where AnimalType = 'CAT' and TagNum >= " & CLng(strVal) & "; "
 					gdb.ExecuteNonQuery(strSQL)
 					gnRetVal = MsgBox("Clear Complete", MsgBoxStyle.Information, "Tag clear")
 				Else
@@ -92,7 +92,7 @@ Partial Friend Class frmSystemSetup
 			gnRetVal = MsgBox("WARNING... Are you sure you want to clear all dog tag numbers >= " & strVal & "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, gcProjectName)
 			If gnRetVal = MsgBoxResult.Yes Then
 				If IsNumeric(strVal) = True Then
-					strSQL = "Update Animals Set TagNum = 0 Where AnimalType = 'DOG' and TagNum >= " & strVal & "; "
+					strSQL = "Update Animals Set TagNum = 0 Where AnimalType = 'DOG' and TagNum >= " & CLng(strVal) & "; "
 					gdb.ExecuteNonQuery(strSQL)
 					gnRetVal = MsgBox("Clear Complete", MsgBoxStyle.Information, "Tag clear")
 				Else

@@ -212,8 +212,8 @@ ERROR_SAVEMUNICIPALITY:
             ' Only "Y" checks the box. Null or any other value leaves it unchecked.
             .chkPrintHeadingOnLicenses.CheckState = IIf(NoNullString(lrRow.Item("PrintHeadingOnLicenses")) = "Y", System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
             .txtCommentForReceipt.Text = NoNullString(lrRow.Item("CommentForEachReceipt"))
-            .chkPreviewReports.CheckState = IIf(CStr(lrRow.Item("PreviewReports")) = "Y", System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
-            .chkPreviewReceipt.CheckState = IIf(CStr(lrRow.Item("PreviewReceipt")) = "Y", System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
+            .chkPreviewReports.CheckState = IIf(NoNullString(lrRow.Item("PreviewReports")) = "Y", System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
+            .chkPreviewReceipt.CheckState = IIf(NoNullString(lrRow.Item("PreviewReceipt")) = "Y", System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
         End With
 
     End Sub

@@ -145,7 +145,7 @@ ErrHandler:
                     dbFeeAllocationsUpdate = gdb.SelectUpdateable("Select * From SexTypesFeesAllocations Where 1=2", "SexID")
                     dbItem = dbFeeAllocationsUpdate.NewRow
 
-                    dbItem.Item("SexType") = VB.Replace(item.Text, "'", "''")
+                    dbItem.Item("SexType") = item.Text
                     dbItem.Item("AnimalType") = item.SubItems(1).Text
                     dbItem.Item("Fee") = CDec(item.SubItems(2).Text)
                     dbItem.Item("Split1") = CDec(item.SubItems(3).Text)
@@ -199,7 +199,8 @@ ErrHandler:
     ''' <summary>
     ''' Sets each animal's LicenseFee to the fee of its sex type, and TotalPaid to that fee plus the
     ''' animal's own LateFee. For example, a fee of 10.00 and a late fee of 5.00 give 15.00. Earlier
-    ''' TotalPaid values are overwritten. All rows are written in one Update.
+    ''' TotalPaid values are overwritten; an animal with no sex type row keeps its fees. All rows are
+    ''' written in one Update.
     ''' </summary>
     Public Sub UpdatePetsWithNewFees()
         Dim sSQL As String
@@ -211,12 +212,14 @@ ErrHandler:
 
 		For	Each dbItem In dbLicenseUpdate.Rows
 
-			sSQL = "Select Fee From SexTypesFeesAllocations Where SexID = " & dbItem("SexID")
+			sSQL = "Select Fee From SexTypesFeesAllocations Where SexID = " & NoNullDecimal(dbItem("SexID"))
 
 			dbAnimals = gdb.SelectRow(sSQL)
 
-			dbItem("LicenseFee") = NoNullDecimal(dbAnimals.Item("Fee"))
-			dbItem("TotalPaid") = NoNullDecimal(dbAnimals.Item("Fee")) + NoNullDecimal(dbItem.Item("LateFee"))
+			If dbAnimals IsNot Nothing Then
+				dbItem("LicenseFee") = NoNullDecimal(dbAnimals.Item("Fee"))
+				dbItem("TotalPaid") = NoNullDecimal(dbAnimals.Item("Fee")) + NoNullDecimal(dbItem.Item("LateFee"))
+			End If
 
 		Next
 

@@ -34,7 +34,7 @@ Module modAPIdeclarations
 	''' </summary>
 	Public Const KEY_ENUMERATE_SUB_KEYS As Short = &H8
 	Public Const KEY_NOTIFY As Short = &H10
-	Public Const KEY_READ As Boolean = True
+	Public Const KEY_READ As Integer = ((STANDARD_RIGHTS_READ Or KEY_QUERY_VALUE Or KEY_ENUMERATE_SUB_KEYS Or KEY_NOTIFY) And (Not SYNCHRONIZE))
 
 	'User can get the value from a ValueName (QueryValue)
 	Public Const REG_SZ As Short = 1
@@ -70,7 +70,7 @@ Module modAPIdeclarations
 	''' On input, lpcbData is the size in bytes of the lpData buffer. On output, it holds the bytes
 	''' written. The string must be sized before the call.
 	''' </summary>
-	Public Declare Ansi Function RegQueryValueExA Lib "ADVAPI32.DLL" (ByVal hKey As Integer, ByVal lpValueName As String, ByVal lpReserved As Integer, ByRef lpType As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByRef lpData As String, ByRef lpcbData As Integer) As Integer
+	Public Declare Ansi Function RegQueryValueExA Lib "ADVAPI32.DLL" (ByVal hKey As Integer, ByVal lpValueName As String, ByVal lpReserved As Integer, ByRef lpType As Integer, ByVal lpData As String, ByRef lpcbData As Integer) As Integer
 
 	''' <summary>
 	''' Free bytes = sectors per cluster * bytes per sector * free clusters, e.g. 8 * 512 * 1000 =

@@ -43,12 +43,13 @@ Module modCusFunctions
 
         Select Case nLen
             Case Is < ln
-                ' Each pass adds all of ch, and the loop stops only when the length equals ln
-                ' exactly.
-                Do Until nLen = ln
+                ' Each pass adds all of ch; a longer ch can pass ln, so the leftmost extra
+                ' characters are cut off.
+                Do Until nLen >= ln
                     str_Renamed = ch & str_Renamed
                     nLen = Len(str_Renamed)
                 Loop
+                str_Renamed = Right(str_Renamed, ln)
             Case Is > ln
                 str_Renamed = Left(str_Renamed, ln)
         End Select
@@ -64,10 +65,11 @@ Module modCusFunctions
 
         Select Case nLen
             Case Is < ln
-                Do Until nLen = ln
+                Do Until nLen >= ln
                     str_Renamed = str_Renamed & ch
                     nLen = Len(str_Renamed)
                 Loop
+                str_Renamed = Left(str_Renamed, ln)
             Case Is > ln
                 str_Renamed = Left(str_Renamed, ln)
         End Select
@@ -228,7 +230,7 @@ Module modCusFunctions
     Public Function FolderExists(ByVal Path As String) As Boolean
         If Path = "" Then
             FolderExists = False
-        ElseIf Trim(Dir(Trim(Path), Microsoft.VisualBasic.FileAttribute.Directory)) = "" Then
+        ElseIf Not System.IO.Directory.Exists(Trim(Path)) Then
             FolderExists = False
         Else
             FolderExists = True
@@ -387,6 +389,8 @@ Module modCusFunctions
                 StateName = "West Virginia"
             Case "WI"
                 StateName = "Wisconsin"
+            Case "WY"
+                StateName = "Wyoming"
             Case Else
                 StateName = ""
         End Select
@@ -491,7 +495,7 @@ errHnd:
                     Case "MMDDYYYY"
                         dt = ConvertDateFormatAUX1(dt, 4)
                     Case "MM/DD/YY"
-                        dt = ConvertDateFormatAUX3(dt)
+                        dt = ConvertDateFormatAUX2(ConvertDateFormatAUX1(dt, 2), 2)
                     Case "MM/DD/YYYY"
                         dt = ConvertDateFormatAUX3(dt)
                     Case Else
@@ -534,14 +538,14 @@ errHnd:
         m = Left(dt, i - 1)
         d = Left(dt, j - 1)
         d = Right(d, Len(d) - i)
-        ' Only the last two year digits are kept. For "3/7/24" this gives m "3", d "7", y "24", so
-        ' the result is "030724", or "03072024" with four digits.
-        y = Right(Right(dt, Len(dt) - j), 2)
+        ' For "3/7/24" this gives m "3", d "7", y "24", so the result is "030724", or "03072024"
+        ' with four digits. A four-digit year keeps its century.
+        y = Right(dt, Len(dt) - j)
 
         If NumYearDigits = 2 Then
-            ConvertDateFormatAUX1 = PadL(m, "0", 2) + PadL(d, "0", 2) + PadL(y, "0", 2)
+            ConvertDateFormatAUX1 = PadL(m, "0", 2) + PadL(d, "0", 2) + PadL(Right(y, 2), "0", 2)
         Else
-            y = "20" + y
+            If Len(y) < 4 Then y = "20" + Right(y, 2)
             ConvertDateFormatAUX1 = PadL(m, "0", 2) + PadL(d, "0", 2) + PadL(y, "0", 4)
         End If
 
@@ -622,7 +626,7 @@ errHnd:
             If Len(dt) > 1 Then
                 ' The first two characters must be a month number from 1 to 12, which rejects
                 ' day-first text such as "13/01/2024".
-                If CDbl(Left(dt, 2)) <= 12 And CDbl(Left(dt, 2)) >= 1 Then
+                If Val(Left(dt, 2)) <= 12 And Val(Left(dt, 2)) >= 1 Then
                     DateIsValid = True
                 Else
                     DateIsValid = False
@@ -698,11 +702,9 @@ errHnd:
 
         End Sub
 
-        Public ReadOnly Property ToString() As String
-            Get
-                Return Text
-            End Get
-        End Property
+        Public Overrides Function ToString() As String
+            Return Text
+        End Function
 
     End Class
 
@@ -722,11 +724,9 @@ errHnd:
 
         End Sub
 
-        Public ReadOnly Property ToString() As String
-            Get
-                Return Text
-            End Get
-        End Property
+        Public Overrides Function ToString() As String
+            Return Text
+        End Function
 
     End Class
 

@@ -102,6 +102,8 @@ Module modMain
         ReadINI()
         GetPrinterName()
         SetupAndOpenConnection()
+        ' Cancelling the database setup leaves no connection, and start-up stops.
+        If gdb Is Nothing Then Exit Sub
 
         If Not File.Exists(gdb.FileName) Then
             MsgBox("The database is not found:" & Environment.NewLine & _
@@ -184,8 +186,8 @@ End Sub
 Public Sub GlobalVarSetup()
     ' Only the first Printer row is read. "Y" means True; any other value means False.
     Dim row As DataRow = gdb.SelectTable("Select * From Printer").Rows(0)
-    glPreviewReports = (CStr(row("PreviewReports")) = "Y")
-    glPreviewReceipt = (CStr(row("PreviewReceipt")) = "Y")
+    glPreviewReports = (NoNullString(row("PreviewReports")) = "Y")
+    glPreviewReceipt = (NoNullString(row("PreviewReceipt")) = "Y")
 End Sub
 
 Public Sub GetPrinterName()

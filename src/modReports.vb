@@ -182,6 +182,7 @@ Module modReports
         Dim frm As New frmReportViewer
         frm.Report = Report
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Sub PrintDirect(ByVal Report As CrystalDecisions.CrystalReports.Engine.ReportDocument)

@@ -159,7 +159,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         ''' <summary>The record selection in Jet SQL: {Table.Column} names its alias, Date(y,m,d) a date.</summary>
         Private Function Selection() As String
             Dim s As String = Regex.Replace(RecordSelectionFormula, "\{(\w+)\.(\w+)\}", Function(m) If(_aliases.ContainsKey(m.Groups(1).Value), _aliases(m.Groups(1).Value), m.Groups(1).Value) & "." & m.Groups(2).Value)
-            Return Regex.Replace(s, "Date\s*\(\s*(\d+)\s*,\s*(\d+)\s*,\s*(\d+)\s*\)", Function(m) "#" & New Date(CInt(m.Groups(1).Value), CInt(m.Groups(2).Value), CInt(m.Groups(3).Value)).ToString(CultureInfo.CurrentCulture) & "#")
+            Return Regex.Replace(s, "Date\s*\(\s*(\d+)\s*,\s*(\d+)\s*,\s*(\d+)\s*\)", Function(m) "#" & New Date(CInt(m.Groups(1).Value), CInt(m.Groups(2).Value), CInt(m.Groups(3).Value)).ToString(CultureInfo.InvariantCulture) & "#")
         End Function
 
         Friend Function Sql() As String

@@ -128,7 +128,7 @@ Namespace JetOleDb
             Dim cmd As SqliteCommand = conn.CreateCommand()
             Dim sql As String = DateLiteral.Replace(jet, Function(m)
                                                              Dim p As New SqliteParameter("@d" & cmd.Parameters.Count, DbType.DateTime)
-                                                             p.Value = Date.Parse(m.Groups(1).Value, CultureInfo.CurrentCulture)
+                                                             p.Value = Date.Parse(m.Groups(1).Value, CultureInfo.InvariantCulture)
                                                              cmd.Parameters.Add(p)
                                                              Return p.ParameterName
                                                          End Function)
