@@ -16,6 +16,26 @@ Public Class DatabaseTests
         Assert.True(modMain.glPreviewReports)
         Assert.Equal("", Scalar("Select Municipality From Municipality"))
         Assert.Equal(1L, Scalar("Select count(*) From Veterinarians Where VetName = 'N/A'"))
+        modMain.gdb.ExecuteNonQuery("Update Printer Set PreviewReports = NULL")
+        modMain.GlobalVarSetup()
+        Assert.False(modMain.glPreviewReports)
+    End Sub
+
+    <Fact>
+    Public Sub Start_StopsWhenTheFirstDatabaseSetupIsCancelled()
+        Dim opened As Db = modMain.gdb
+        modMain.gdb = Nothing
+        PetLicensing.My.MySettings.Default.Database = ""
+        Using answers As New Dialogs(Function(f)
+                                         If Not TypeOf f Is frmDBSetup Then Return Dialogs.MessageBox(f, DialogResult.Yes)
+                                         DirectCast(f, frmDBSetup).btnCancel.PerformClick()
+                                         Return True
+                                     End Function)
+            modMain.Main()
+            Assert.Contains(answers.Seen, Function(s) s.Contains("Database Path Not Set."))
+        End Using
+        Assert.Null(modMain.gdb)
+        modMain.gdb = opened
     End Sub
 
     <Fact>
@@ -62,6 +82,14 @@ Public Class DatabaseTests
         Assert.Equal(1L, Scalar("Select count(*) From Animals Where LicenseExp > #1/1/2026#"))
         modMain.gdb.ExecuteNonQuery("Update Animals Set LicenseExp = " & Db.ToSql(Today))
         Assert.Equal(0L, Scalar("Select count(*) From Animals Where LicenseExp < Date()"))
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            modMain.gdb.ExecuteNonQuery("Update Animals Set LicenseDate = " & Db.ToSql(CObj(#3/2/2026#)) & ", LicenseExp = " & Db.ToSql(#3/2/2026#))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(1L, Scalar("Select count(*) From Animals Where LicenseDate = #3/2/2026# and LicenseExp = #3/2/2026#"))
     End Sub
 
     <Fact>

@@ -24,6 +24,11 @@ Public Class OwnerAndPetTests
         frm.cmdSearch.PerformClick()
         Assert.Equal({"REX", "TOM"}, frm.tvMain.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).OrderBy(Function(s) s).ToArray())
         Assert.Equal("JONES, BOB", frm.tvMain.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = "TOM").Nodes(0).Text)
+        modMain.gdb.ExecuteNonQuery("Update Animals Set TagNum = 1000 Where Name = 'MAX'")
+        frm.txtSearchString.Text = "1,000"
+        frm.cmdSearch.PerformClick()
+        Assert.Equal("MAX", frm.tvMain.Nodes(0).Text)
+        Assert.True(frm.cmdSearch.Enabled)
         frm.Close()
     End Sub
 
@@ -39,17 +44,36 @@ Public Class OwnerAndPetTests
         Assert.Equal("O'BRIEN 3 ST. MARY'S RD", Scalar("Select LastName || ' ' || Address From Owners Where OwnerID = 3"))
         Assert.Equal("SPRINGFIELD", Scalar("Select City From Owners O, ZipCodes Z Where O.CityStateZipID = Z.CityStateZipID and O.OwnerID = 3"))
 
+        ' Another CARL O'BRIEN lives elsewhere; replacing keeps him as he is.
+        modMain.gdb.ExecuteNonQuery("Insert Into Owners (LastName, FirstName, Address, CityStateZipID) Values ('O''BRIEN', 'CARL', '9 PINE ST', 2)")
         Dim again As New modMain.Owner With {.Mode = "ADD"}
-        Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.Yes))
+        Dim answer As DialogResult = DialogResult.No
+        Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, answer))
             frm = New frmOwner(again)
             frm.Show()
             frm.txtLastName.Text = "O'BRIEN" : frm.txtFirstName.Text = "CARL" : frm.txtAddress.Text = "3 ST. MARY'S RD" : frm.txtPhone.Text = "5550001111"
             frm.cmdSave.PerformClick()
+            Assert.Equal("O'BRIEN 3 ST. MARY'S RD", frm.txtLastName.Text & " " & frm.txtAddress.Text)
+            answer = DialogResult.Yes
+            frm.cmdSave.PerformClick()
             Assert.Contains(answers.Seen, Function(s) s.Contains("This name already exists, replace?"))
         End Using
         Assert.Equal(3, again.OwnerID)
-        Assert.Equal(3L, Scalar("Select count(*) From Owners"))
+        Assert.Equal(4L, Scalar("Select count(*) From Owners"))
         Assert.Equal("(555) 000-1111", Scalar("Select Phone From Owners Where OwnerID = 3"))
+        Assert.Equal("9 PINE ST 2", Scalar("Select Address || ' ' || CityStateZipID || coalesce(Phone, '') From Owners Where OwnerID = 4"))
+
+        modMain.gdb.ExecuteNonQuery("Update Owners Set Address = '3 ST. MARY''S RD' Where OwnerID = 4")
+        Dim twice As New modMain.Owner With {.Mode = "ADD"}
+        Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.OK))
+            frm = New frmOwner(twice)
+            frm.Show()
+            frm.txtLastName.Text = "O'BRIEN" : frm.txtFirstName.Text = "CARL" : frm.txtAddress.Text = "3 ST. MARY'S RD"
+            frm.cmdSave.PerformClick()
+            Assert.Contains(answers.Seen, Function(s) s.Contains("This name already exists 2 times."))
+        End Using
+        Assert.Equal("ADD", twice.Mode)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -80,6 +104,12 @@ Public Class OwnerAndPetTests
         frm.cmdSave.Enabled = True
         frm.txtOwnerID.Text = "2"
         frm.txtPetName.Text = "FIDO"
+        modMain.gdb.ExecuteNonQuery("Update TagNumbers Set Locked = 'Y'")
+        Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.OK) OrElse (TypeOf f Is frmNewTagNumber AndAlso Click(DirectCast(f, frmNewTagNumber).cmdCancel)))
+            frm.cmdSave.PerformClick()
+            Assert.Contains(answers.Seen, Function(s) s.Contains("Someone else is trying to license a pet"))
+        End Using
+        modMain.gdb.ExecuteNonQuery("Update TagNumbers Set Locked = 'N'")
         Dim printed As New StringWriter()
         Dim stdout As TextWriter = Console.Out
         Console.SetOut(printed)

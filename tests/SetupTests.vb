@@ -14,6 +14,7 @@ Public Class SetupTests
 
     <Fact>
     Public Sub Save_WritesEveryTabAndRepricesThePets()
+        modMain.gdb.ExecuteNonQuery("Update Printer Set PreviewReceipt = NULL")
         Dim frm As New frmSystemSetup()
         frm.Show()
         Assert.Equal("SPRINGFIELD", frm.txtMunicipality.Text)
@@ -25,7 +26,7 @@ Public Class SetupTests
         frm.txtStartingDogTagNumber.Text = "100"
         frm.Save("")
         Assert.Equal("CHATHAM", Scalar("Select Municipality From Municipality"))
-        Assert.Equal("N", Scalar("Select PreviewReports From Printer"))
+        Assert.Equal("NN", Scalar("Select PreviewReports || PreviewReceipt From Printer"))
         Assert.False(modMain.glPreviewReports)
         Assert.Equal(3L, Scalar("Select count(*) From ZipCodes"))
         Assert.Equal(2L, Scalar("Select count(*) From Veterinarians"))
@@ -41,6 +42,7 @@ Public Class SetupTests
         modMain.gdb.ExecuteNonQuery("Insert Into Veterinarians (VetName) Values ('DR. HOOF')")
         modMain.gdb.ExecuteNonQuery("Insert Into SexTypesFeesAllocations (SexType, AnimalType, Fee) Values ('SPAYED', 'CAT', 4)")
         modMain.gdb.ExecuteNonQuery("Insert Into ZipCodes (City, State, Zip) Values ('ROCHESTER', 'IL', '62563')")
+        modMain.gdb.ExecuteNonQuery("Insert Into Animals (OwnerID, AnimalType, Name, LicenseFee, TotalPaid) Values (2, 'CAT', 'KIT', 3, 3)")
         Dim frm As New frmSystemSetup()
         frm.Show()
         Item(frm.lstVetNameTable, "DR. HOOF").Remove()
@@ -50,6 +52,7 @@ Public Class SetupTests
         Assert.Equal("N/A", Scalar("Select VetName From Veterinarians"))
         Assert.Equal(2L, Scalar("Select count(*) From ZipCodes"))
         Assert.Equal(0L, Scalar("Select count(*) From SexTypesFeesAllocations Where SexType = 'SPAYED'"))
+        Assert.Equal(3D, modMain.gdb.SelectRow("Select TotalPaid From Animals Where Name = 'KIT'")("TotalPaid"))
         frm.Close()
     End Sub
 
