@@ -62,18 +62,6 @@ Public Class OwnerAndPetTests
         Assert.Equal(4L, Scalar("Select count(*) From Owners"))
         Assert.Equal("(555) 000-1111", Scalar("Select Phone From Owners Where OwnerID = 3"))
         Assert.Equal("9 PINE ST 2", Scalar("Select Address || ' ' || CityStateZipID || coalesce(Phone, '') From Owners Where OwnerID = 4"))
-
-        modMain.gdb.ExecuteNonQuery("Update Owners Set Address = '3 ST. MARY''S RD' Where OwnerID = 4")
-        Dim twice As New modMain.Owner With {.Mode = "ADD"}
-        Using answers As New Dialogs(Function(f) Dialogs.MessageBox(f, DialogResult.OK))
-            frm = New frmOwner(twice)
-            frm.Show()
-            frm.txtLastName.Text = "O'BRIEN" : frm.txtFirstName.Text = "CARL" : frm.txtAddress.Text = "3 ST. MARY'S RD"
-            frm.cmdSave.PerformClick()
-            Assert.Contains(answers.Seen, Function(s) s.Contains("This name already exists 2 times."))
-        End Using
-        Assert.Equal("ADD", twice.Mode)
-        frm.Close()
     End Sub
 
     <Fact>

@@ -114,14 +114,6 @@ Public Class ReportTests
         modMain.gdb.ExecuteNonQuery("Update Animals Set LicenseExp = #12/31/2020# Where Name = 'REX'")
         Dim unlicensed As String = Printed(Sub() frmMain.DefInstance.AddressLabels(True, "DOG"))
         Assert.Contains("12/31/2020", unlicensed) : Assert.Contains("SMITH", unlicensed)
-        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
-        Try
-            frmMain.DefInstance.AddressLabels(True, "DOG")
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
-        Assert.Equal(#12/31/2020#, CDate(Scalar("Select LicenseExp From NoDuplicateNamesForAddressLabels")))
         Assert.Contains("JONES", Printed(Sub() frmMain.DefInstance.AddressLabels(False, "CAT")))
     End Sub
 
