@@ -10,10 +10,10 @@ Friend Class frmAddEditSexTypeAllocation
 	End Sub
 	
 	Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-		' A non-numeric fee or split makes CDec fail and jumps to Err_Renamed. The message is
+		' A non-numeric fee or split makes CDec fail and jumps to ErrHandler. The message is
 		' shown and the dialog stays open. Fields assigned before the failure keep their new
 		' values, but Mode is not set to SAVED.
-		On Error GoTo Err_Renamed
+		On Error GoTo ErrHandler
 		If Trim(txtSexType.Text) <> "" Then
 			' The split total is checked only for dogs whose sex type does not contain MULT. Cat
 			' types skip the check, yet their hidden split fields are still saved below.
@@ -43,7 +43,7 @@ Friend Class frmAddEditSexTypeAllocation
 			gnRetVal = MsgBox("Sex type cannot be blank", MsgBoxStyle.Information, gcProjectName)
 		End If
 		Exit Sub
-Err_Renamed: 
+ErrHandler: 
 		MsgBox(Err.Description)
 	End Sub
 	

@@ -23,7 +23,7 @@ Friend Class frmPet
 	End Sub
 	
 	Private Sub cboPetSexType_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboPetSexType.SelectedIndexChanged
-		On Error GoTo L0
+		On Error GoTo ErrHandler
 		If AllowOptionButtonClick Then
             If Not CalcLicenseFee() Then
                 LockAllButtons()
@@ -31,7 +31,7 @@ Friend Class frmPet
 		End If
 		
 		Exit Sub
-L0: 
+ErrHandler: 
 		MsgBox(Err.Description)
 	End Sub
 	
@@ -69,7 +69,7 @@ L0:
     End Sub
 	
     Private Sub cmdDelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDelete.Click
-        On Error GoTo L0
+        On Error GoTo ErrHandler
         gnRetVal = MsgBox("Are you sure you want to delete this record?", MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, gcProjectName)
         If gnRetVal = MsgBoxResult.Yes Then
             Dim strSQL As String = "Delete From Animals Where AnimalID = " & txtAnimalID.Text
@@ -78,12 +78,12 @@ L0:
             Me.Close()
         End If
         Exit Sub
-L0:
+ErrHandler:
         MsgBox(Err.Description)
     End Sub
 	
     Private Sub cmdNewVet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNewVet.Click
-        On Error GoTo L0
+        On Error GoTo ErrHandler
         
         VetTable_Renamed.Mode = "ADD"
         Dim fVet As New frmAddEditVet()
@@ -107,30 +107,30 @@ L0:
             End If
         End If
         Exit Sub
-L0:
+ErrHandler:
         MsgBox(Err.Description)
     End Sub
 	
 	Private Sub cmdOwnerSearch_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOwnerSearch.Click
-		On Error GoTo L0
+		On Error GoTo ErrHandler
 		GetOwnerList()
 		
 		Exit Sub
-L0: 
+ErrHandler: 
 		MsgBox(Err.Description)
 	End Sub
 	
 	Private Sub cmdReprint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReprint.Click
-		On Error GoTo L0
+		On Error GoTo ErrHandler
 		PrintLicense(CInt(txtAnimalID.Text), 1)
 		
 		Exit Sub
-L0: 
+ErrHandler: 
 		MsgBox(Err.Description)
 	End Sub
 	
     Private Sub cmdSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click
-        On Error GoTo L0
+        On Error GoTo ErrHandler
         If FieldsAreValid() Then
             If Not TagTableInUse() Then
                 LockTagTable()
@@ -176,13 +176,13 @@ L0:
             End If
         End If
         Exit Sub
-L0:
+ErrHandler:
         MsgBox(Err.Description)
         UnLockTagTable()
     End Sub
 	
     Private Sub cmdSaveOnly_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSaveOnly.Click
-        On Error GoTo L0
+        On Error GoTo ErrHandler
         If FieldsAreValid() Then
             If SavePet() Then
                 Me.Close()
@@ -192,7 +192,7 @@ L0:
         End If
 
         Exit Sub
-L0:
+ErrHandler:
         MsgBox(Err.Description)
     End Sub
 	
@@ -328,29 +328,29 @@ L0:
     End Function
 
     Private Sub txtLastName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtLastName.KeyDown
-        On Error GoTo L0
+        On Error GoTo ErrHandler
         If eventArgs.KeyCode = System.Windows.Forms.Keys.Enter Then GetOwnerList()
         Exit Sub
-L0:
+ErrHandler:
         MsgBox(Err.Description)
     End Sub
 
     Private Sub txtLateFee_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtLateFee.Leave
-        On Error GoTo L0
+        On Error GoTo ErrHandler
 
         txtLateFee.Text = FormatCurrency(txtLateFee.Text, 2)
         lblTotalPaid.Text = FormatCurrency(CDec(lblLicenseFee.Text) + CDec(txtLateFee.Text), 2)
 
         Exit Sub
-L0:
+ErrHandler:
         MsgBox(Err.Description)
     End Sub
 
     Private Sub txtLicenseFee_LostFocus()
-        On Error GoTo L0
+        On Error GoTo ErrHandler
         lblTotalPaid.Text = FormatCurrency(CDec(lblLicenseFee.Text) + CDec(txtLateFee.Text), 2)
         Exit Sub
-L0:
+ErrHandler:
         MsgBox(Err.Description)
     End Sub
 

@@ -204,7 +204,7 @@ End Sub
 ''' set) is reported as no printers installed. Returns False after any error.
 ''' </summary>
 Function SetupPrinter(ByVal printers As System.Drawing.Printing.PrinterSettings.StringCollection) As Boolean
-    On Error GoTo L0
+    On Error GoTo ErrHandler
     If ThePrinter_Renamed.Name = "Default" Then
         Dim DefPrinter As String
 
@@ -213,7 +213,7 @@ Function SetupPrinter(ByVal printers As System.Drawing.Printing.PrinterSettings.
     End If
 
     Return True
-L0:
+ErrHandler:
     If Err.Number = 91 Then
         gnRetVal = MsgBox("You must have at least one printer installed", MsgBoxStyle.Critical, "Error, no printers found")
     Else
