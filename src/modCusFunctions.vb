@@ -33,47 +33,47 @@ Module modCusFunctions
     End Function
 
 
-    Public Function PadL(ByVal str_Renamed As String, ByVal ch As String, ByVal ln As Byte) As String
+    Public Function PadL(ByVal Text As String, ByVal ch As String, ByVal ln As Byte) As String
         Dim nLen As Byte
 
-        str_Renamed = Trim(str_Renamed)
+        Text = Trim(Text)
         ' ln and nLen are Byte, so widths run from 0 to 255. For example, PadL(" 7 ", "0", 2)
         ' gives "07", and PadL("12345", "0", 3) keeps the leftmost chars, "123".
-        nLen = Len(str_Renamed)
+        nLen = Len(Text)
 
         Select Case nLen
             Case Is < ln
                 ' Each pass adds all of ch; a longer ch can pass ln, so the leftmost extra
                 ' characters are cut off.
                 Do Until nLen >= ln
-                    str_Renamed = ch & str_Renamed
-                    nLen = Len(str_Renamed)
+                    Text = ch & Text
+                    nLen = Len(Text)
                 Loop
-                str_Renamed = Right(str_Renamed, ln)
+                Text = Right(Text, ln)
             Case Is > ln
-                str_Renamed = Left(str_Renamed, ln)
+                Text = Left(Text, ln)
         End Select
-        PadL = str_Renamed
+        PadL = Text
     End Function
 
-    Public Function PadR(ByVal str_Renamed As String, ByVal ch As String, ByVal ln As Byte) As String
+    Public Function PadR(ByVal Text As String, ByVal ch As String, ByVal ln As Byte) As String
         Dim nLen As Byte
 
         ' Truncation keeps the leftmost ln characters, as in PadL.
-        str_Renamed = Trim(str_Renamed)
-        nLen = Len(str_Renamed)
+        Text = Trim(Text)
+        nLen = Len(Text)
 
         Select Case nLen
             Case Is < ln
                 Do Until nLen >= ln
-                    str_Renamed = str_Renamed & ch
-                    nLen = Len(str_Renamed)
+                    Text = Text & ch
+                    nLen = Len(Text)
                 Loop
-                str_Renamed = Left(str_Renamed, ln)
+                Text = Left(Text, ln)
             Case Is > ln
-                str_Renamed = Left(str_Renamed, ln)
+                Text = Left(Text, ln)
         End Select
-        PadR = str_Renamed
+        PadR = Text
     End Function
 
     Public Function NoNullString(ByRef Item As String) As String
@@ -241,10 +241,10 @@ Module modCusFunctions
     End Sub
 
 
-    Public Function MonthNumber(ByVal MonthName_Renamed As String) As Short
+    Public Function MonthNumber(ByVal MonthName As String) As Short
         ' The comparison is case-sensitive and uses full English names only. Anything else gives
         ' -1.
-        Select Case MonthName_Renamed
+        Select Case MonthName
             Case "January"
                 MonthNumber = 1
             Case "February"
