@@ -53,7 +53,7 @@ Friend Class frmDBBackup
     End Sub
 
 	
-	Private Sub obFloppy_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles obDesktop.CheckedChanged
+	Private Sub obDesktop_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles obDesktop.CheckedChanged
         Dim rbSender As System.Windows.Forms.RadioButton = CType(eventSender, System.Windows.Forms.RadioButton)
         ' A switch raises this on both buttons; only the newly checked one calls SetButtons.
         If rbSender.Checked Then

@@ -99,13 +99,13 @@ Friend Class frmDBRestore
 
     End Sub
 
-    Private Sub obFloppy_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles obDesktop.CheckedChanged
+    Private Sub obDesktop_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles obDesktop.CheckedChanged
 
-        Dim eventArg As System.Windows.Forms.RadioButton = CType(eventSender, System.Windows.Forms.RadioButton)
+        Dim rbSender As System.Windows.Forms.RadioButton = CType(eventSender, System.Windows.Forms.RadioButton)
 
         ' CheckedChanged fires on both the button losing and the one gaining the check, so only
         ' the newly checked one refreshes the buttons.
-        If eventArg.Checked Then
+        If rbSender.Checked Then
 
             SetButtons()
 
@@ -115,9 +115,9 @@ Friend Class frmDBRestore
 
     Private Sub obOther_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles obOther.CheckedChanged
 
-        Dim eventArg As System.Windows.Forms.RadioButton = CType(eventSender, System.Windows.Forms.RadioButton)
+        Dim rbSender As System.Windows.Forms.RadioButton = CType(eventSender, System.Windows.Forms.RadioButton)
 
-        If eventArg.Checked Then
+        If rbSender.Checked Then
 
             SetButtons()
 

@@ -46,7 +46,7 @@ Partial Class frmMain
     Friend WithEvents tbbReport As System.Windows.Forms.ToolBarButton
     Friend WithEvents tvMain As System.Windows.Forms.TreeView
     Friend WithEvents tbbOwner As System.Windows.Forms.ToolBarButton
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuReports As System.Windows.Forms.MenuItem
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
@@ -75,7 +75,7 @@ Partial Class frmMain
         Me.mnuSetupDatabase = New System.Windows.Forms.MenuItem()
         Me.mnuSep2 = New System.Windows.Forms.MenuItem()
         Me.mnuExit = New System.Windows.Forms.MenuItem()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.mnuReports = New System.Windows.Forms.MenuItem()
         Me.mnuAbout = New System.Windows.Forms.MenuItem()
         Me.mnuVersion = New System.Windows.Forms.MenuItem()
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
@@ -272,7 +272,7 @@ Partial Class frmMain
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSystem, Me.MenuItem1, Me.mnuAbout})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSystem, Me.mnuReports, Me.mnuAbout})
         '
         'mnuSystem
         '
@@ -315,10 +315,10 @@ Partial Class frmMain
         Me.mnuExit.Index = 6
         Me.mnuExit.Text = "E&xit"
         '
-        'MenuItem1
+        'mnuReports
         '
-        Me.MenuItem1.Index = 1
-        Me.MenuItem1.Text = "Reports"
+        Me.mnuReports.Index = 1
+        Me.mnuReports.Text = "Reports"
         '
         'mnuAbout
         '

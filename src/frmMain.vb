@@ -697,10 +697,10 @@ Friend Class frmMain
 
     End Enum
 
-    Private Sub MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        Dim rpt As New frmReports()
-        rpt.ShowDialog()
-        rpt.Dispose()
+    Private Sub mnuReports_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuReports.Click
+        Dim frm As New frmReports()
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private m_FirstActivation As Boolean = True

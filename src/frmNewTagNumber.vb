@@ -90,9 +90,9 @@ ErrHandler:
         'Get next tag number
         Dim row As DataRow = gdb.SelectRow("Select * From TagNumbers")
 
-        ' With gcMultDog the tag box starts empty, and DataIsValid rejects it until a number
+        ' With glMultDog the tag box starts empty, and DataIsValid rejects it until a number
         ' is typed.
-        If Not gcMultDog Then
+        If Not glMultDog Then
             If Trim(CStr(row.Item("EachPetHasOwnTag"))) = "Y" Then
                 If gcAnimalType = "DOG" Then
                     txtNextTagNumber.Text = row.Item("StartingDogTagNumber").ToString

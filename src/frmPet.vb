@@ -135,9 +135,9 @@ ErrHandler:
             If Not TagTableInUse() Then
                 LockTagTable()
                 If InStr(UCase(cboPetSexType.Text), "MULT") <> 0 Then
-                    gcMultDog = True
+                    glMultDog = True
                 Else
-                    gcMultDog = False
+                    glMultDog = False
                 End If
                 Dim frmTagNumber As New frmNewTagNumber(Me)
                 frmTagNumber.ShowDialog()

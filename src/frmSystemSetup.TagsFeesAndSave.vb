@@ -206,7 +206,7 @@ ErrHandler:
         Dim sSQL As String
 		Dim dbLicenseUpdate As DataUpdater
 		Dim dbItem As DataRow
-		Dim dbAnimals As DataRow
+		Dim dbSexType As DataRow
 
 		dbLicenseUpdate = gdb.SelectUpdateable("Select * From Animals", "AnimalID")
 
@@ -214,11 +214,11 @@ ErrHandler:
 
 			sSQL = "Select Fee From SexTypesFeesAllocations Where SexID = " & NoNullDecimal(dbItem("SexID"))
 
-			dbAnimals = gdb.SelectRow(sSQL)
+			dbSexType = gdb.SelectRow(sSQL)
 
-			If dbAnimals IsNot Nothing Then
-				dbItem("LicenseFee") = NoNullDecimal(dbAnimals.Item("Fee"))
-				dbItem("TotalPaid") = NoNullDecimal(dbAnimals.Item("Fee")) + NoNullDecimal(dbItem.Item("LateFee"))
+			If dbSexType IsNot Nothing Then
+				dbItem("LicenseFee") = NoNullDecimal(dbSexType.Item("Fee"))
+				dbItem("TotalPaid") = NoNullDecimal(dbSexType.Item("Fee")) + NoNullDecimal(dbItem.Item("LateFee"))
 			End If
 
 		Next

@@ -13,7 +13,7 @@ Module modMain
     Public glPreviewReceipt As Boolean
 
     Public gcAnimalType As String
-    Public gcMultDog As Boolean
+    Public glMultDog As Boolean
     Public glAllowComboClick As Boolean
 
     Public gdb As Db
