@@ -53,7 +53,6 @@ Friend Class frmMain
 	
 	Private Sub frmMain_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim rs As DataRow
-        Dim ex As Exception
         Try
 
             ' The updater is started as a separate process and not awaited. A launch failure only
@@ -61,8 +60,8 @@ Friend Class frmMain
             If My.Settings.CheckForUpdates Then
                 Try
                     Process.Start(String.Format("{0}\updater.exe", AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar)), "/checknow -minuseractions")
-                Catch ex2 As Exception
-                    MessageBox.Show(String.Format("Error checking for updates...{0}{0}{1}", vbCrLf, ex2.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Catch ex As Exception
+                    MessageBox.Show(String.Format("Error checking for updates...{0}{0}{1}", vbCrLf, ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
             End If
@@ -79,7 +78,7 @@ Friend Class frmMain
 
             'Check the system setup
             If Trim(rs("Municipality")) = "" Or Trim(rs("TreasurersName")) = "" Or Trim(rs("Address")) = "" Or Trim(rs("City")) = "" Or Trim(rs("State")) = "" Or Trim(rs("Zip")) = "" Or Trim(rs("County")) = "" Then
-                gnRetVal = MsgBox("You must setup the Municipality info before using this program.", 64, gcProjectName)
+                gnRetVal = MsgBox("You must setup the Municipality info before using this program.", MsgBoxStyle.Information, gcProjectName)
                 gnSetupErrorGotoTab = 0
                 Dim frm As New frmSystemSetup
                 frm.ShowDialog()
@@ -90,8 +89,7 @@ Friend Class frmMain
 
             rs = Nothing
 
-        Catch ex2 As Exception
-            ex = ex2
+        Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub

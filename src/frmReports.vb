@@ -9,22 +9,22 @@ Friend Class frmReports
         ' False goes with the button captioned for all dogs; only the two buttons captioned for
         ' unlicensed animals pass True. The species text is upper case "DOG" or "CAT" in every
         ' label call.
-        frmMain.DefInstance.AddressLabels((False), ("DOG"))
+        frmMain.DefInstance.AddressLabels(False, "DOG")
 		
 	End Sub
 
     Private Sub cmdAddressLabelsForUnlicensedDogs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddressLabelsForUnlicensedDogs.Click
-        frmMain.DefInstance.AddressLabels((True), ("DOG"))
+        frmMain.DefInstance.AddressLabels(True, "DOG")
 		
 	End Sub
 	
     Private Sub cmdCatAddressLabelsAll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCatAddressLabelsAll.Click
-        frmMain.DefInstance.AddressLabels((False), ("CAT"))
+        frmMain.DefInstance.AddressLabels(False, "CAT")
 		
 	End Sub
 	
     Private Sub cmdCatAddressLabelsNotLicensed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCatAddressLabelsNotLicensed.Click
-        frmMain.DefInstance.AddressLabels((True), ("CAT"))
+        frmMain.DefInstance.AddressLabels(True, "CAT")
 		
 	End Sub
 	
@@ -104,12 +104,12 @@ Friend Class frmReports
     ''' same True flag.
     ''' </summary>
     Private Sub cmdDogSexSummaryByTableSplits_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDogSexSummaryByTableSplits.Click
-        DogSexSummaryByTableSplitsReport((True))
+        DogSexSummaryByTableSplitsReport(True)
 
     End Sub
 	
     Private Sub cmdDogSexSummaryByTableSplitsByTagNumbers_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDogSexSummaryByTableSplitsByTagNumbers.Click
-        DogSexSummaryByTableSplitsReportByTagNumbers((True))
+        DogSexSummaryByTableSplitsReportByTagNumbers(True)
 
     End Sub
 
@@ -131,7 +131,7 @@ Friend Class frmReports
     Private Sub cmdDogTagNumbersForCountyByDateRange_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDogTagNumbersForCountyByDateRange.Click
         ' The caption reads "(3) Dog Tag Numbers Condensed (by Date)"; the county wording appears
         ' only in the names.
-        DogTagNumbersForCountyReportByDateRange((True))
+        DogTagNumbersForCountyReportByDateRange(True)
 
     End Sub
 	
@@ -170,7 +170,7 @@ Friend Class frmReports
     Private Sub cmdTagNumbers_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTagNumbers.Click
         ' Every report call from this form that takes a flag passes True, so the False path is
         ' never reached from these buttons.
-        DogTagNumbersReport((True))
+        DogTagNumbersReport(True)
 
     End Sub
 

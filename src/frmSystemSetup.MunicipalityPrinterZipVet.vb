@@ -230,8 +230,6 @@ ERROR_SAVEMUNICIPALITY:
         Dim VBPrinters As System.Drawing.Printing.PrinterSettings.StringCollection
         Dim Printer As String
 
-        Dim lsDefaultPrinter As String
-
         lu = gdb.SelectUpdateable("Select * From Printer")
         lrRow = lu.Rows.Item(0)
 
@@ -265,8 +263,7 @@ ERROR_SAVEMUNICIPALITY:
         If ThePrinter_Renamed.Name = "Default" Then
             ' "Default" is stored as the name, while the driver is set to the name
             ' GetDefaultPrinter returns.
-            lsDefaultPrinter = GetDefaultPrinter(System.Drawing.Printing.PrinterSettings.InstalledPrinters)
-            ThePrinter_Renamed.Driver = lsDefaultPrinter
+            ThePrinter_Renamed.Driver = GetDefaultPrinter(System.Drawing.Printing.PrinterSettings.InstalledPrinters)
         End If
         SavePrinterName()
 

@@ -7,7 +7,7 @@ Module modBackup
         Try
             ' Only an exact match to the desktop path gets the file name appended; any other
             ' destination must already be a full file path.
-            If destination = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory).ToString Then
+            If destination = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) Then
                 destination = destination & "\PetLicensing.mdb"
             End If
 

@@ -206,10 +206,7 @@ End Sub
 Function SetupPrinter(ByVal printers As System.Drawing.Printing.PrinterSettings.StringCollection) As Boolean
     On Error GoTo ErrHandler
     If ThePrinter_Renamed.Name = "Default" Then
-        Dim DefPrinter As String
-
-        DefPrinter = GetDefaultPrinter(printers)
-        ThePrinter_Renamed.Driver = DefPrinter
+        ThePrinter_Renamed.Driver = GetDefaultPrinter(printers)
     End If
 
     Return True

@@ -7,7 +7,7 @@ Module modRestore
     ''' </summary>
     Public Function Restore(ByRef source As String) As Boolean
         Try
-            If source = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory).ToString() Then
+            If source = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) Then
                 source = source & "\PetLicensing.mdb"
                 If Not FileExists(source) Then
                     MsgBox("A backup database file does not exist on the Desktop, please run the backup process first.", MsgBoxStyle.OkOnly, "Restore Database Message")
