@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Answers the modal dialogs a job opens, as a user would: each tick hands every open form of the
+''' Answers the modal dialogs the program opens, as a user would: each tick hands every open form of the
 ''' program (a message box too) to the answer, which clicks or closes it.
 ''' </summary>
 Public Class Dialogs

@@ -1,4 +1,4 @@
-/* Stand-in for the one Windows kernel32 call a job reaches: GetProfileStringA, read by
+/* Stand-in for the one Windows kernel32 call the program reaches: GetProfileStringA, read by
    modCusFunctions.GetDefaultPrinter. There is no win.ini here, so it answers as Windows does
    for a missing entry: the default string is copied into the buffer and its length returned. */
 #include <string.h>
