@@ -150,6 +150,7 @@ Friend Class frmMain
     Public Sub mnuVersion_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuVersion.Click
         Dim frm As New frmAbout
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Public Sub AddressLabels(ByVal UseDate As Boolean, ByVal AnimalType As String)
